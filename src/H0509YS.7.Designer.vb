@@ -1,0 +1,49 @@
+Partial Class H0509YS
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents lblレジ As System.Windows.Forms.Label
+    Public WithEvents txtレジFrom As NnsTextBox.NnsTextBox
+    Public WithEvents lblレジNote As System.Windows.Forms.Label
+    Public WithEvents txtレポートTo As NnsTextBox.NnsTextBox
+    Public WithEvents lblレポートから As System.Windows.Forms.Label
+    Public WithEvents lblレポート As System.Windows.Forms.Label
+    Public WithEvents txtレポートFrom As NnsTextBox.NnsTextBox
+    Public WithEvents lblレポートNote As System.Windows.Forms.Label
+    Public WithEvents lblクラスNote As System.Windows.Forms.Label
+    Public WithEvents txt委託To As NnsTextBox.NnsTextBox
+    Public WithEvents lbl委託から As System.Windows.Forms.Label
+    Public WithEvents lbl委託 As System.Windows.Forms.Label
+    Public WithEvents txt委託From As NnsTextBox.NnsTextBox
+    Public WithEvents lbl委託Note As System.Windows.Forms.Label
+    Public WithEvents txtクラスTo As NnsTextBox.NnsTextBox
+    Public WithEvents lblクラスNmTo As System.Windows.Forms.Label
+    Public WithEvents lblクラスから As System.Windows.Forms.Label
+    Public WithEvents lblクラスNmFrom As System.Windows.Forms.Label
+    Public WithEvents txtクラスFrom As NnsTextBox.NnsTextBox
+    Public WithEvents cboクラスTo As System.Windows.Forms.ComboBox
+    Public WithEvents cboクラスFrom As System.Windows.Forms.ComboBox
+    Public WithEvents txt担当者To As NnsTextBox.NnsTextBox
+    Public WithEvents lbl担当者NmTo As System.Windows.Forms.Label
+    Public WithEvents lbl担当者から As System.Windows.Forms.Label
+    Public WithEvents lbl担当者NmFrom As System.Windows.Forms.Label
+    Public WithEvents lbl担当者 As System.Windows.Forms.Label
+    Public WithEvents txt担当者From As NnsTextBox.NnsTextBox
+    Public WithEvents lbl担当者Note As System.Windows.Forms.Label
+    Public WithEvents cbo担当者To As System.Windows.Forms.ComboBox
+    Public WithEvents cbo担当者From As System.Windows.Forms.ComboBox
+    Public WithEvents txt得意先To As NnsTextBox.NnsTextBox
+    Public WithEvents lbl得意先NmTo As System.Windows.Forms.Label
+    Public WithEvents lbl得意先から As System.Windows.Forms.Label
+    Public WithEvents lbl得意先NmFrom As System.Windows.Forms.Label
+    Public WithEvents lbl得意先 As System.Windows.Forms.Label
+    Public WithEvents txt得意先From As NnsTextBox.NnsTextBox
+    Public WithEvents lbl得意先Note As System.Windows.Forms.Label
+    Public WithEvents cbo得意先to As System.Windows.Forms.ComboBox
+    Public WithEvents cbo得意先From As System.Windows.Forms.ComboBox
+    Public WithEvents txt商品To As NnsTextBox.NnsTextBox
+    Public WithEvents lbl商品NmTo As System.Windows.Forms.Label
+    Public WithEvents lbl商品から As System.Windows.Forms.Label
+    Public WithEvents lbl商品NmFrom As System.Windows.Forms.Label
+    Public WithEvents lbl商品 As System.Windows.Forms.Label
+    Public WithEvents txt商品From As NnsTextBox.NnsTextBox
+End Class

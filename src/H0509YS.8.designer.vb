@@ -1,0 +1,50 @@
+Partial Class H0509YS
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents lbl商品Note As System.Windows.Forms.Label
+    Public WithEvents cbo商品To As System.Windows.Forms.ComboBox
+    Public WithEvents cbo日付To As System.Windows.Forms.ComboBox
+    Public WithEvents cbo部門To As System.Windows.Forms.ComboBox
+    Public WithEvents cbo分類To As System.Windows.Forms.ComboBox
+    Public WithEvents cbo大分類To As System.Windows.Forms.ComboBox
+    Public WithEvents cbo店舗To As System.Windows.Forms.ComboBox
+    Public WithEvents lbl分類Note As System.Windows.Forms.Label
+    Public WithEvents lbl大分類Note As System.Windows.Forms.Label
+    Public WithEvents lbl部門NmTo As System.Windows.Forms.Label
+    Public WithEvents lbl分類NmTo As System.Windows.Forms.Label
+    Public WithEvents lbl大分類NmTo As System.Windows.Forms.Label
+    Public WithEvents lbl店舗NmTo As System.Windows.Forms.Label
+    Public WithEvents lbl部門NmFrom As System.Windows.Forms.Label
+    Public WithEvents lbl分類NmFrom As System.Windows.Forms.Label
+    Public WithEvents lbl大分類NmFrom As System.Windows.Forms.Label
+    Public WithEvents lbl店舗NmFrom As System.Windows.Forms.Label
+    Public WithEvents lbl日付NmFrom As System.Windows.Forms.Label
+    Public WithEvents lbl部門から As System.Windows.Forms.Label
+    Public WithEvents lbl分類から As System.Windows.Forms.Label
+    Public WithEvents lbl大分類から As System.Windows.Forms.Label
+    Public WithEvents lbl店舗から As System.Windows.Forms.Label
+    Public WithEvents txt部門To As NnsTextBox.NnsTextBox
+    Public WithEvents txt分類To As NnsTextBox.NnsTextBox
+    Public WithEvents txt大分類To As NnsTextBox.NnsTextBox
+    Public WithEvents txt店舗To As NnsTextBox.NnsTextBox
+    Public WithEvents lbl日付 As System.Windows.Forms.Label
+    Public WithEvents txt日付From As NnsTextBox.NnsTextBox
+    Public WithEvents lbl部門 As System.Windows.Forms.Label
+    Public WithEvents txt部門From As NnsTextBox.NnsTextBox
+    Public WithEvents lbl分類 As System.Windows.Forms.Label
+    Public WithEvents txt分類From As NnsTextBox.NnsTextBox
+    Public WithEvents lbl大分類 As System.Windows.Forms.Label
+    Public WithEvents txt大分類From As NnsTextBox.NnsTextBox
+    Public WithEvents lbl店舗 As System.Windows.Forms.Label
+    Public WithEvents txt店舗From As NnsTextBox.NnsTextBox
+    Public WithEvents cbo部門From As System.Windows.Forms.ComboBox
+    Public WithEvents cbo分類From As System.Windows.Forms.ComboBox
+    Public WithEvents cbo大分類From As System.Windows.Forms.ComboBox
+    Public WithEvents cbo店舗From As System.Windows.Forms.ComboBox
+    Public WithEvents cbo日付From As System.Windows.Forms.ComboBox
+    Public WithEvents lblメーカーNmTo As System.Windows.Forms.Label
+    Public WithEvents lblメーカーNmFrom As System.Windows.Forms.Label
+    Public WithEvents lblメーカーから As System.Windows.Forms.Label
+    Public WithEvents txtメーカーTo As NnsTextBox.NnsTextBox
+    Public WithEvents lblメーカー As System.Windows.Forms.Label
+End Class
