@@ -4,6 +4,25 @@ Partial Public Class H0509YS
     '****************************************************
     '項目Data の定義
     '****************************************************
+    Public Structure 項目
+        Public mstrName As String
+        Public mintFlag As Integer
+        Public mintKey As Integer
+        Public mintPosX As Integer
+        Public mintPosY As Integer
+        Public mintIndex As Integer
+        Public mintHome As Integer
+        Public mintNoteFlag As Integer
+        Public mstrNoteContents As String
+        Public mintToTxtFlag As Integer
+        Public mlngInitFrom As Long
+        Public mlngInitTo As Long
+        Public mstrInitFrom As String
+        Public mstrInitTo As String
+        Public mintNnsMaxByte As Integer
+        Public mintCopyFlag As Integer
+        Public mstrMemo1 As String
+    End Structure
 
 #Region "SQL指定文の作成"
     ''' <summary>

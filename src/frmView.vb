@@ -1,0 +1,3 @@
+Public Class frmView
+
+End Class
