@@ -46,9 +46,12 @@ Namespace NnsTextBox
         Public Property Nnsﾏｲﾅｽ As Boolean
 
         Private Shared ReadOnly SJis As Encoding = Encoding.GetEncoding("Shift_JIS")
+        ' Only a box that was entered is checked when it is left.
+        Private mEntered As Boolean
 
         Protected Overrides Sub OnEnter(e As EventArgs)
             MyBase.OnEnter(e)
+            mEntered = True
             If NnsSelAll Then SelectAll()
         End Sub
 
@@ -95,7 +98,7 @@ Namespace NnsTextBox
 
         Protected Overrides Sub OnValidating(e As CancelEventArgs)
             MyBase.OnValidating(e)
-            If Not NnsExitCheck Then Return
+            If Not NnsExitCheck OrElse Not mEntered Then Return
             If Text.Trim = "" Then
                 Text = NnsDefault
                 Return
@@ -110,6 +113,7 @@ Namespace NnsTextBox
                 SelectAll()
                 Return
             End If
+            mEntered = False
             Text = Format(value, NnsFormat)
         End Sub
 
