@@ -6,6 +6,8 @@ Imports System.Threading
 Public Module Ui
 
     Private mMarshal As Control
+    ' Answers that are still waiting; a test's end drops them.
+    Private ReadOnly mPending As New List(Of Windows.Forms.Timer)
 
     ''' <summary>Runs body on the forms thread and hands back what it threw.</summary>
     Public Sub Run(ByVal body As Action)
@@ -30,6 +32,10 @@ Public Module Ui
                             Catch ex As Exception
                                 err = ExceptionDispatchInfo.Capture(ex)
                             End Try
+                            For Each t In mPending
+                                t.Dispose()
+                            Next
+                            mPending.Clear()
                         End Sub)
         If err IsNot Nothing Then err.Throw()
     End Sub
@@ -64,9 +70,11 @@ Public Module Ui
                                    Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso match(x))
                                    If f Is Nothing Then Return
                                    timer.Stop()
+                                   mPending.Remove(timer)
                                    timer.Dispose()
                                    answer(f)
                                End Sub
+        mPending.Add(timer)
         timer.Start()
     End Sub
 

@@ -4,7 +4,7 @@
 set -e
 cd "$(dirname "$0")/.."
 bash stubs/db/setup.sh
-dotnet build tests/H0509YS.Tests.vbproj -c Release -nologo -v q
+dotnet build tests/H0509YS.Tests.vbproj -c Release -nologo -v q -clp:ErrorsOnly
 cd tests/bin/Release/net48
 export MONO_IOMAP=all FONTCONFIG_FILE="$PWD/fonts.conf"
 run=(mono xunit.console.exe H0509YS.Tests.dll -noappdomain -parallel none)
