@@ -1,7 +1,7 @@
 ' Stand-in for the output parts of the report engine GrapeCity.ActiveReports, which no registry
 ' serves here: the preview control (Viewer.Win.Viewer), the PDF export (Export.Pdf.Section.PdfExport,
 ' each page drawn as a picture into a PDF file through PDFsharp) and printing through
-' System.Drawing.Printing (PrintExtension.Print).
+' System.Drawing.Printing (PrintExtension.Print), each page drawn as a picture.
 Imports System.ComponentModel
 Imports System.Drawing.Printing
 Imports System.Runtime.CompilerServices
@@ -24,7 +24,12 @@ Namespace GrapeCity.ActiveReports
                 End If
                 Dim index As Integer = 0
                 AddHandler pd.PrintPage, Sub(sender, e)
-                                             document.Pages(index).Draw(e.Graphics)
+                                             ' Each page goes to the printer as a picture, in hundredths of an inch.
+                                             Dim page = document.Pages(index)
+                                             Using bmp = page.ToBitmap(200)
+                                                 e.Graphics.PageUnit = GraphicsUnit.Display
+                                                 e.Graphics.DrawImage(bmp, New RectangleF(0, 0, page.Width * 100, page.Height * 100))
+                                             End Using
                                              index += 1
                                              e.HasMorePages = index < document.Pages.Count
                                          End Sub

@@ -270,7 +270,7 @@ Namespace GrapeCity.ActiveReports.Document
     End Class
 
     Public MustInherit Class PageItem
-        Friend MustOverride Sub Draw(ByVal g As Graphics)
+        Friend MustOverride Sub Draw(ByVal g As Graphics, ByVal dpi As SizeF)
     End Class
 
     Public Class PageText
@@ -289,13 +289,15 @@ Namespace GrapeCity.ActiveReports.Document
             mBorder = border
         End Sub
 
-        Friend Overrides Sub Draw(ByVal g As Graphics)
+        Friend Overrides Sub Draw(ByVal g As Graphics, ByVal dpi As SizeF)
+            Dim rect As New RectangleF(Bounds.X * dpi.Width, Bounds.Y * dpi.Height, Bounds.Width * dpi.Width, Bounds.Height * dpi.Height)
+            Dim pad As Single = 0.05F * dpi.Width
             Using format As New StringFormat With {.LineAlignment = StringAlignment.Center, .Alignment = CType(mAlignment, StringAlignment)}
-                g.DrawString(Text, mFont, Brushes.Black, Bounds, format)
+                g.DrawString(Text, mFont, Brushes.Black, New RectangleF(rect.X + pad, rect.Y, rect.Width - 2 * pad, rect.Height), format)
             End Using
             If mBorder Then
-                Using pen As New Pen(Color.Black, 1 / 72.0F)
-                    g.DrawRectangle(pen, Bounds.X, Bounds.Y, Bounds.Width, Bounds.Height)
+                Using pen As New Pen(Color.Black, dpi.Width / 72.0F)
+                    g.DrawRectangle(pen, rect.X, rect.Y, rect.Width, rect.Height)
                 End Using
             End If
         End Sub
@@ -309,9 +311,9 @@ Namespace GrapeCity.ActiveReports.Document
             mX1 = x1 : mY1 = y1 : mX2 = x2 : mY2 = y2 : mWeight = weight
         End Sub
 
-        Friend Overrides Sub Draw(ByVal g As Graphics)
-            Using pen As New Pen(Color.Black, mWeight / 72.0F)
-                g.DrawLine(pen, mX1, mY1, mX2, mY2)
+        Friend Overrides Sub Draw(ByVal g As Graphics, ByVal dpi As SizeF)
+            Using pen As New Pen(Color.Black, mWeight * dpi.Width / 72.0F)
+                g.DrawLine(pen, mX1 * dpi.Width, mY1 * dpi.Height, mX2 * dpi.Width, mY2 * dpi.Height)
             End Using
         End Sub
     End Class
@@ -332,13 +334,13 @@ Namespace GrapeCity.ActiveReports.Document
             Return Items.OfType(Of PageText)().OrderBy(Function(t) t.Bounds.Top).ThenBy(Function(t) t.Bounds.Left).Select(Function(t) t.Text).ToList()
         End Function
 
-        ''' <summary>Draws the page in inches onto g.</summary>
-        Public Sub Draw(ByVal g As Graphics)
+        ''' <summary>Draws the page onto g in device pixels (inches times the device's dots per inch).</summary>
+        Friend Sub Draw(ByVal g As Graphics)
             Dim state = g.Save()
-            g.PageUnit = GraphicsUnit.Inch
+            g.PageUnit = GraphicsUnit.Pixel
             g.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
             For Each item In Items
-                item.Draw(g)
+                item.Draw(g, New SizeF(g.DpiX, g.DpiY))
             Next
             g.Restore(state)
         End Sub

@@ -116,7 +116,8 @@ Namespace clsCommDB
             Try
                 Using dlg As New SaveFileDialog
                     dlg.Title = mstrCSV_Write_Title
-                    dlg.InitialDirectory = mstrCSV_Write_Path
+                    dlg.InitialDirectory = Path.Combine(mstrPATH, mstrCSV_Write_Path)
+                    Directory.CreateDirectory(dlg.InitialDirectory)
                     dlg.FileName = mstrCSV_Write_Name
                     dlg.Filter = mstrCSV_Write_Filter
                     dlg.OverwritePrompt = True

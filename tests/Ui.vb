@@ -64,7 +64,7 @@ Public Module Ui
                    End Sub)
     End Sub
 
-    Private Sub AnswerForm(ByVal match As Func(Of Form, Boolean), ByVal answer As Action(Of Form))
+    Public Sub AnswerForm(ByVal match As Func(Of Form, Boolean), ByVal answer As Action(Of Form))
         Dim timer As New Windows.Forms.Timer With {.Interval = 200}
         AddHandler timer.Tick, Sub()
                                    Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso match(x))
