@@ -75,13 +75,13 @@ Partial Public Class H0509YS
                 dtb = gdtbMaker
             Case "txt得意先From"
                 lblNM = lbl得意先NmFrom
-                intMaster = C_担当者T
+                intMaster = C_得意先T
                 dtb = gdtbKmf
                 lblNMTo = lbl得意先NmTo
                 txtCopyTo = txt得意先To
             Case "txt得意先To"
                 lblNM = lbl得意先NmTo
-                intMaster = C_担当者T
+                intMaster = C_得意先T
                 dtb = gdtbKmf
             Case "txtクラスFrom"
                 lblNM = lblクラスNmFrom
