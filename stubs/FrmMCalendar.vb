@@ -15,6 +15,7 @@ Namespace FrmMCalendar
             StartPosition = FormStartPosition.Manual
             FormBorderStyle = FormBorderStyle.FixedToolWindow
             KeyPreview = True
+            mclMCalender1.Font = New Font("ＭＳ ゴシック", 9.75F)
             mclMCalender1.MaxSelectionCount = 1
             mclMCalender1.Location = New Point(0, 0)
             Controls.Add(mclMCalender1)

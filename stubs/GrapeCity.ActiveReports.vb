@@ -329,11 +329,6 @@ Namespace GrapeCity.ActiveReports.Document
             Me.Height = height
         End Sub
 
-        ''' <summary>The page's texts, top to bottom.</summary>
-        Public Function Texts() As List(Of String)
-            Return Items.OfType(Of PageText)().OrderBy(Function(t) t.Bounds.Top).ThenBy(Function(t) t.Bounds.Left).Select(Function(t) t.Text).ToList()
-        End Function
-
         ''' <summary>Draws the page onto g in device pixels (inches times the device's dots per inch).</summary>
         Friend Sub Draw(ByVal g As Graphics)
             Dim state = g.Save()

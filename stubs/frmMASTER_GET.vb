@@ -39,7 +39,7 @@ Namespace frmMASTER_GET
 
         Public Sub New()
             Text = "検索"
-            StartPosition = FormStartPosition.CenterParent
+            StartPosition = FormStartPosition.CenterScreen
             Size = New Size(480, 450)
             KeyPreview = True
             MinimizeBox = False

@@ -13,6 +13,6 @@ if [ "$need" = 1 ]; then
   DEBIAN_FRONTEND=noninteractive apt-get install -y -q mono-complete xvfb xauth postgresql cups \
     printer-driver-cups-pdf poppler-utils fonts-ipafont-gothic fonts-vlgothic
 fi
-lpstat -r >/dev/null 2>&1 || { cupsd; sleep 2; }
+lpstat -r 2>/dev/null | grep -q "is running" || { cupsd; sleep 2; }
 lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd 2>/dev/null
 echo "host ready"

@@ -14,8 +14,13 @@ Public Class PreviewTests
         Return pages
     End Function
 
+    ''' <summary>The page's texts, top to bottom, left to right.</summary>
+    Friend Shared Function TextList(ByVal page As Page) As List(Of String)
+        Return page.Items.OfType(Of PageText)().OrderBy(Function(t) t.Bounds.Top).ThenBy(Function(t) t.Bounds.Left).Select(Function(t) t.Text).ToList()
+    End Function
+
     Friend Shared Function Texts(ByVal page As Page) As String
-        Return String.Join("|", page.Texts())
+        Return String.Join("|", TextList(page))
     End Function
 
     Friend Shared Sub SampleRange(ByVal f As Global.H0509YS.H0509YS)
@@ -33,7 +38,7 @@ Public Class PreviewTests
                        f.chk受領書.Checked = True
                        Dim pages = Preview(f)
                        Assert.Equal(12, pages.Count)
-                       Dim order = pages.Select(Function(p) p.Texts()(0) & " " & p.Texts()(6)).ToList()
+                       Dim order = pages.Select(Function(p) TextList(p)(0) & " " & TextList(p)(6)).ToList()
                        Assert.Equal({"納  品  書 1001", "納  品  書（控） 1001", "受  領  書 1001", "納  品  書 1003"}, order.Take(4))
                        Assert.Equal({"納  品  書 1002", "納  品  書 1004", "受  領  書 1004"}, {order(6), order(9), order(11)})
                        Dim first = Texts(pages(0))
@@ -58,7 +63,7 @@ Public Class PreviewTests
                    Dim f = Screen.Open()
                    Try
                        SampleRange(f)
-                       Dim slips = Function() String.Join(",", Preview(f).Select(Function(p) p.Texts()(6)))
+                       Dim slips = Function() String.Join(",", Preview(f).Select(Function(p) TextList(p)(6)))
                        f.txt店舗From.Text = "2" : f.txt店舗To.Text = "2"
                        Assert.Equal("1002", slips())
                        f.txt店舗From.Text = "0" : f.txt店舗To.Text = "99999"
@@ -71,7 +76,7 @@ Public Class PreviewTests
                        f.txtレポートFrom.Text = "1002" : f.txtレポートTo.Text = "1003"
                        f.gint敬称 = 1
                        Dim pages = Preview(f)
-                       Assert.Equal("1003,1002", String.Join(",", pages.Select(Function(p) p.Texts()(6))))
+                       Assert.Equal("1003,1002", String.Join(",", pages.Select(Function(p) TextList(p)(6))))
                        Assert.Contains("さくら食品株式会社|御中", Texts(pages(0)))
                    Finally
                        f.Close()
