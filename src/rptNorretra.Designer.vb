@@ -689,7 +689,6 @@ Partial Public Class rptNorretra
         'rptNorretra
         '
         Me.PageSettings.MarginLeft = 0.4!
-        Me.PageSettings.MarginRight = 0.4!
         Me.PageSettings.MarginTop = 0.4!
         Me.PageSettings.MarginBottom = 0.4!
         Me.Sections.Add(Me.GroupHeader1)

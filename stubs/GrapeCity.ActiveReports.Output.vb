@@ -84,7 +84,7 @@ Namespace GrapeCity.ActiveReports.Export.Pdf.Section
     Public Class PdfExport
         Inherits Component
 
-        Public Property Dpi As Single = 150
+        Private Const Dpi As Single = 150
 
         Public Sub Export(ByVal document As SectionDocument, ByVal filePath As String)
             Using pdf As New PdfSharp.Pdf.PdfDocument

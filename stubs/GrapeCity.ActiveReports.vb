@@ -1,6 +1,6 @@
 ' Stand-in for the report engine GrapeCity.ActiveReports (section reports), which no registry serves
-' here. A plain engine of its own: a report is a list of sections (page header, group headers,
-' detail, group footers, page footer) holding text boxes, labels and lines placed in inches. Run
+' here. A plain engine of its own: a report is a list of sections (group headers, detail, group
+' footers) holding text boxes, labels and lines placed in inches. Run
 ' binds the text boxes to the rows of DataSource, breaks the groups where their field changes,
 ' raises each section's Format event and lays the sections out onto pages, which are drawn with
 ' System.Drawing (see GrapeCity.ActiveReports.Output.vb for viewing, PDF and printing).
@@ -14,7 +14,6 @@ Namespace GrapeCity.ActiveReports
         Public Property PaperWidth As Single = 8.27F
         Public Property PaperHeight As Single = 11.69F
         Public Property MarginLeft As Single = 0.4F
-        Public Property MarginRight As Single = 0.4F
         Public Property MarginTop As Single = 0.4F
         Public Property MarginBottom As Single = 0.4F
     End Class
@@ -64,7 +63,6 @@ Namespace GrapeCity.ActiveReports
         ''' <summary>Lays the report out onto Document.Pages.</summary>
         Public Sub Run(ByVal syncDocument As Boolean)
             Document.Pages.Clear()
-            mPage = Nothing
             RaiseEvent ReportStart(Me, EventArgs.Empty)
             Dim rows As List(Of DataRow) = DataRows()
             Dim headers = Sections.OfType(Of GroupHeader)().ToList()
@@ -84,8 +82,7 @@ Namespace GrapeCity.ActiveReports
                 End If
                 CurrentRow = rows(r)
                 For i As Integer = level To headers.Count - 1
-                    If r > 0 AndAlso (headers(i).NewPage = SectionReportModel.NewPage.Before OrElse headers(i).NewPage = SectionReportModel.NewPage.BeforeAfter) Then
-                        FinishPage()
+                    If r > 0 AndAlso headers(i).NewPage = SectionReportModel.NewPage.Before Then
                         StartPage()
                     End If
                     PrintSection(headers(i))
@@ -97,35 +94,22 @@ Namespace GrapeCity.ActiveReports
                     PrintSection(footers(i))
                 Next
             End If
-            FinishPage()
             CurrentRow = Nothing
         End Sub
 
         Private Function DataRows() As List(Of DataRow)
             If TypeOf DataSource Is DataTable Then Return DirectCast(DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
-            If TypeOf DataSource Is DataView Then Return DirectCast(DataSource, DataView).Cast(Of DataRowView)().Select(Function(v) v.Row).ToList()
             Return New List(Of DataRow)
         End Function
 
         Private Function PageBottom() As Single
-            Dim footer = Sections.OfType(Of PageFooter)().FirstOrDefault()
-            Return PageSettings.PaperHeight - PageSettings.MarginBottom - If(footer Is Nothing, 0, footer.Height)
+            Return PageSettings.PaperHeight - PageSettings.MarginBottom
         End Function
 
         Private Sub StartPage()
             mPage = New Page(PageSettings.PaperWidth, PageSettings.PaperHeight)
             Document.Pages.Add(mPage)
             mY = PageSettings.MarginTop
-            For Each s In Sections.OfType(Of PageHeader)()
-                PrintSection(s)
-            Next
-        End Sub
-
-        Private Sub FinishPage()
-            mY = PageBottom()
-            For Each s In Sections.OfType(Of PageFooter)()
-                PrintSection(s)
-            Next
         End Sub
 
         ''' <summary>Binds, formats and places one section at the current position.</summary>
@@ -134,13 +118,11 @@ Namespace GrapeCity.ActiveReports
                 If c.DataField <> "" AndAlso CurrentRow IsNot Nothing Then c.Value = CurrentRow(c.DataField)
             Next
             s.OnFormat()
-            If Not s.Visible Then Return
-            If Not TypeOf s Is PageHeader AndAlso Not TypeOf s Is PageFooter AndAlso mY + s.Height > PageBottom() Then
-                FinishPage()
+            If mY + s.Height > PageBottom() Then
                 StartPage()
             End If
             For Each c In s.Controls
-                If c.Visible Then c.Render(mPage, PageSettings.MarginLeft, mY)
+                c.Render(mPage, PageSettings.MarginLeft, mY)
             Next
             mY += s.Height
         End Sub
@@ -154,8 +136,6 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
     Public Enum NewPage
         None
         Before
-        After
-        BeforeAfter
     End Enum
 
     Public Enum TextAlignment
@@ -167,7 +147,6 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
     Public MustInherit Class Section
         Public Property Name As String = ""
         Public Property Height As Single
-        Public Property Visible As Boolean = True
         Public ReadOnly Property Controls As New List(Of ARControl)
 
         Public Event Format As EventHandler
@@ -175,14 +154,6 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
         Friend Sub OnFormat()
             RaiseEvent Format(Me, EventArgs.Empty)
         End Sub
-    End Class
-
-    Public Class PageHeader
-        Inherits Section
-    End Class
-
-    Public Class PageFooter
-        Inherits Section
     End Class
 
     Public Class Detail
@@ -205,7 +176,6 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
         Public Property Top As Single
         Public Property Width As Single
         Public Property Height As Single
-        Public Property Visible As Boolean = True
 
         Friend MustOverride Sub Render(ByVal page As Page, ByVal x As Single, ByVal y As Single)
     End Class

@@ -63,7 +63,6 @@ Namespace clsSNAME
             Public mintKAISYA As Integer
             Public mintMAIN As Integer
             Public mlngSUB As Long
-            Public mstrNM As String
             Public mdecVALUE1 As Decimal
         End Structure
 
@@ -73,14 +72,13 @@ Namespace clsSNAME
 
         ''' <summary>Reads the SNAME row of mudtSNAME(0)'s KAISYA, MAIN and SUB.</summary>
         Public Function fncその他名_get() As Boolean
-            Dim cmd As New OracleCommand("select NM, VALUE1 from SNAME where KAISYA = :k and MAIN = :m and SUB = :s", mcnnMate)
+            Dim cmd As New OracleCommand("select VALUE1 from SNAME where KAISYA = :k and MAIN = :m and SUB = :s", mcnnMate)
             cmd.Parameters.Add("k", mudtSNAME(0).mintKAISYA)
             cmd.Parameters.Add("m", mudtSNAME(0).mintMAIN)
             cmd.Parameters.Add("s", mudtSNAME(0).mlngSUB)
             Dim reader = cmd.ExecuteReader()
             Try
                 If Not reader.Read() Then Return False
-                mudtSNAME(0).mstrNM = reader("NM").ToString
                 mudtSNAME(0).mdecVALUE1 = If(IsDBNull(reader("VALUE1")), 0D, CDec(reader("VALUE1")))
                 Return True
             Finally
