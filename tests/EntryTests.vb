@@ -3,9 +3,7 @@ Public Class EntryTests
 
     <Fact>
     Public Sub CodeEntry_ShowsTheNameAndCopiesItToTheToBox()
-        Ui.Run(Sub()
-                   Dim f = Screen.Open()
-                   Try
+        Screen.Use(Sub(f)
                        Screen.Type(f.txt店舗From, "1")
                        Assert.Equal({"本店", "1", "本店"}, {f.lbl店舗NmFrom.Text, f.txt店舗To.Text, f.lbl店舗NmTo.Text})
                        Assert.Same(f.txt店舗To, f.ActiveControl)
@@ -13,17 +11,12 @@ Public Class EntryTests
                        Assert.Equal({"有限会社みどり文具", "1002", "有限会社みどり文具"}, {f.lbl得意先NmFrom.Text, f.txt得意先To.Text, f.lbl得意先NmTo.Text})
                        Screen.Type(f.txt担当者From, "2")
                        Assert.Equal({"佐藤　花子", "2", "佐藤　花子"}, {f.lbl担当者NmFrom.Text, f.txt担当者To.Text, f.lbl担当者NmTo.Text})
-                   Finally
-                       f.Close()
-                   End Try
-               End Sub)
+                   End Sub)
     End Sub
 
     <Fact>
     Public Sub CodeEntry_UnknownCodeAndCopyFlagRules()
-        Ui.Run(Sub()
-                   Dim f = Screen.Open()
-                   Try
+        Screen.Use(Sub(f)
                        Screen.Type(f.txt店舗From, "7")
                        Assert.Equal({"", "7", ""}, {f.lbl店舗NmFrom.Text, f.txt店舗To.Text, f.lbl店舗NmTo.Text})
                        ' The To box's own code names itself and copies nothing back.
@@ -33,31 +26,21 @@ Public Class EntryTests
                        f.gudt項目Data(11).mintCopyFlag = 0
                        Screen.Type(f.txt担当者From, "1")
                        Assert.Equal({"山田　太郎", "99999"}, {f.lbl担当者NmFrom.Text, f.txt担当者To.Text})
-                   Finally
-                       f.Close()
-                   End Try
-               End Sub)
+                   End Sub)
     End Sub
 
     <Fact>
     Public Sub Combo_PutsTheCodeAndNameOfThePickedRow()
-        Ui.Run(Sub()
-                   Dim f = Screen.Open()
-                   Try
+        Screen.Use(Sub(f)
                        f.cbo得意先From.SelectedIndex = 2
                        Ui.Raise(f.cbo得意先From, "OnSelectionChangeCommitted")
                        Assert.Equal({"1003", "さくら食品株式会社"}, {f.txt得意先From.Text, f.lbl得意先NmFrom.Text})
-                   Finally
-                       f.Close()
-                   End Try
-               End Sub)
+                   End Sub)
     End Sub
 
     <Fact>
     Public Sub SearchList_PicksACodeOrCancels()
-        Ui.Run(Sub()
-                   Dim f = Screen.Open()
-                   Try
+        Screen.Use(Sub(f)
                        Dim rows As String = Nothing
                        Dim condition As String = Nothing
                        Ui.Answer(Of frmMASTER_GET.mfrmMASTER_GET)(Sub(d)
@@ -82,17 +65,12 @@ Public Class EntryTests
                        Assert.Equal("1001,1002,1003", rows)
                        Assert.Equal("0", f.txt得意先From.Text)
                        Assert.Same(f.txt得意先From, f.ActiveControl)
-                   Finally
-                       f.Close()
-                   End Try
-               End Sub)
+                   End Sub)
     End Sub
 
     <Fact>
     Public Sub Calendar_OpensOnTheBoxDateAndWritesThePickedDay()
-        Ui.Run(Sub()
-                   Dim f = Screen.Open()
-                   Try
+        Screen.Use(Sub(f)
                        f.txt日付From.Text = "2024/05/10"
                        Dim opened As Date
                        Ui.Answer(Of FrmMCalendar.mFrmMCalendar)(Sub(c)
@@ -109,17 +87,12 @@ Public Class EntryTests
                        Ui.Answer(Of FrmMCalendar.mFrmMCalendar)(Sub(c) c.Close())
                        Ui.Raise(f.cbo日付To, "OnClick")
                        Assert.Equal(before, f.txt日付To.Text)
-                   Finally
-                       f.Close()
-                   End Try
-               End Sub)
+                   End Sub)
     End Sub
 
     <Fact>
     Public Sub HelpLine_FollowsTheFocusAndArrowsMoveBetweenBoxes()
-        Ui.Run(Sub()
-                   Dim f = Screen.Open()
-                   Try
+        Screen.Use(Sub(f)
                        f.txt得意先From.Focus()
                        Ui.Pump(100)
                        Assert.StartsWith("得意先コードを入力して下さい。", f.lblMessage.Text)
@@ -129,17 +102,12 @@ Public Class EntryTests
                        Assert.StartsWith("担当者コードを入力して下さい。", f.lblMessage.Text)
                        Ui.Press(f.txt担当者From, Keys.Up)
                        Assert.Same(f.txt得意先To, f.ActiveControl)
-                   Finally
-                       f.Close()
-                   End Try
-               End Sub)
+                   End Sub)
     End Sub
 
     <Fact>
     Public Sub F3_BringsBackTheInitialValues()
-        Ui.Run(Sub()
-                   Dim f = Screen.Open()
-                   Try
+        Screen.Use(Sub(f)
                        Screen.Type(f.txt店舗From, "2")
                        f.txt日付From.Text = "2024/05/01"
                        f.chk受領書.Checked = True
@@ -150,10 +118,7 @@ Public Class EntryTests
                        Assert.True(f.chk納品書.Checked)
                        Assert.False(f.chk受領書.Checked)
                        Assert.Equal("", f.lblMessage.Text)
-                   Finally
-                       f.Close()
-                   End Try
-               End Sub)
+                   End Sub)
     End Sub
 
     <Fact>
@@ -164,18 +129,13 @@ Public Class EntryTests
         Dim copy = Text.RegularExpressions.Regex.Replace(sjis.GetString(original), "<Xml年月>[^<]*<", "<Xml年月>年月,1,0,200,480,6,0,0,,1,202404,202405,6,0,売上年月<")
         File.WriteAllBytes(ini, sjis.GetBytes(copy))
         Try
-            Ui.Run(Sub()
-                       Dim f = Screen.Open()
-                       Try
+            Screen.Use(Sub(f)
                            Assert.True(f.txt年月From.Visible)
                            Assert.Equal({"2024/04", "2024/05", "2024/04/01", "2024/05/31"}, {f.txt年月From.Text, f.txt年月To.Text, f.txt日付From.Text, f.txt日付To.Text})
                            f.gudtSystmInfo.mintSIME = 20
                            Ui.Press(f.txt店舗From, Keys.F3)
                            Assert.Equal({"2024/03/21", "2024/05/20"}, {f.txt日付From.Text, f.txt日付To.Text})
-                       Finally
-                           f.Close()
-                       End Try
-                   End Sub)
+                       End Sub)
         Finally
             File.WriteAllBytes(ini, original)
         End Try
@@ -183,9 +143,7 @@ Public Class EntryTests
 
     <Fact>
     Public Sub InputBox_FormatsOnLeavingAndKeepsAValueOutOfRange()
-        Ui.Run(Sub()
-                   Dim f = Screen.Open()
-                   Try
+        Screen.Use(Sub(f)
                        Screen.Type(f.txt日付From, "20240105")
                        Assert.Equal("2024/01/05", f.txt日付From.Text)
                        Dim message As String = Nothing
@@ -195,10 +153,7 @@ Public Class EntryTests
                        Assert.Same(f.txt担当者From, f.ActiveControl)
                        Screen.Type(f.txt担当者From, "")
                        Assert.Equal("0", f.txt担当者From.Text)
-                   Finally
-                       f.Close()
-                   End Try
-               End Sub)
+                   End Sub)
     End Sub
 
 End Class

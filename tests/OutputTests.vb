@@ -5,23 +5,21 @@ Public Class OutputTests
     Private Shared Sub AnswerSave(ByVal fileName As String)
         Ui.AnswerForm(Function(d) d.GetType.Name = "DialogForm",
                       Sub(d)
-                               Dim buttons = d.Controls.OfType(Of Button)()
-                               If fileName Is Nothing Then
-                                   buttons.First(Function(b) b.Text = "Cancel").PerformClick()
-                               Else
-                                   d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = fileName
-                                   buttons.First(Function(b) b.Text = "Save").PerformClick()
-                               End If
-                           End Sub)
+                          Dim buttons = d.Controls.OfType(Of Button)()
+                          If fileName Is Nothing Then
+                              buttons.First(Function(b) b.Text = "Cancel").PerformClick()
+                          Else
+                              d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = fileName
+                              buttons.First(Function(b) b.Text = "Save").PerformClick()
+                          End If
+                      End Sub)
     End Sub
 
     <Fact>
     Public Sub F7_WritesThePdfFileChosenInTheDialog()
-        Ui.Run(Sub()
-                   Dim f = Screen.Open()
-                   Dim pdf = Path.Combine(Path.GetTempPath(), "h0509ys-test.PDF")
-                   File.Delete(pdf)
-                   Try
+        Dim pdf = Path.Combine(Path.GetTempPath(), "h0509ys-test.PDF")
+        File.Delete(pdf)
+        Screen.Use(Sub(f)
                        PreviewTests.SampleRange(f)
                        AnswerSave(pdf)
                        Ui.Press(f.txt店舗From, Keys.F7)
@@ -30,19 +28,14 @@ Public Class OutputTests
                        Assert.StartsWith("%PDF", content)
                        Assert.Equal(4, Text.RegularExpressions.Regex.Matches(content, "/Type\s*/Page\b").Count)
                        Assert.Equal("ＰＤＦを作成しました", f.lblMessage.Text)
-                   Finally
-                       f.Close()
-                   End Try
-               End Sub)
+                   End Sub)
     End Sub
 
     <Fact>
     Public Sub F7_CancelOrAnotherExtensionWritesNoFile()
-        Ui.Run(Sub()
-                   Dim f = Screen.Open()
-                   Dim txt = Path.Combine(Path.GetTempPath(), "h0509ys-test.txt")
-                   File.Delete(txt)
-                   Try
+        Dim txt = Path.Combine(Path.GetTempPath(), "h0509ys-test.txt")
+        File.Delete(txt)
+        Screen.Use(Sub(f)
                        PreviewTests.SampleRange(f)
                        AnswerSave(Nothing)
                        Ui.Press(f.txt店舗From, Keys.F7)
@@ -53,17 +46,12 @@ Public Class OutputTests
                        Assert.False(File.Exists(txt))
                        Assert.Equal("", f.lblMessage.Text)
                        Assert.Equal(0, f.ProgressBar1.Value)
-                   Finally
-                       f.Close()
-                   End Try
-               End Sub)
+                   End Sub)
     End Sub
 
     <Fact>
     Public Sub F6_PrintsToTheSetPrinterOrAsksForOne()
-        Ui.Run(Sub()
-                   Dim f = Screen.Open()
-                   Try
+        Screen.Use(Sub(f)
                        PreviewTests.SampleRange(f)
                        Dim asked = 0
                        Dim isPrintDialog = Function(d As Form) d.GetType.Name = "DialogForm" AndAlso d.Text = "Print"
@@ -94,10 +82,7 @@ Public Class OutputTests
                        End While
                        Assert.True(printed())
                        Assert.Equal("", f.lblMessage.Text)
-                   Finally
-                       f.Close()
-                   End Try
-               End Sub)
+                   End Sub)
     End Sub
 
 End Class

@@ -30,9 +30,7 @@ Public Class PreviewTests
 
     <Fact>
     Public Sub F5_ShowsOnePagePerSlipAndTypeWithLinesTotalsAndTaxes()
-        Ui.Run(Sub()
-                   Dim f = Screen.Open()
-                   Try
+        Screen.Use(Sub(f)
                        SampleRange(f)
                        f.chk控え.Checked = True
                        f.chk受領書.Checked = True
@@ -51,17 +49,12 @@ Public Class PreviewTests
                        Assert.Contains("掛返", Texts(pages(9)))
                        Assert.Equal("", f.lblMessage.Text)
                        Assert.Equal(0, f.ProgressBar1.Value)
-                   Finally
-                       f.Close()
-                   End Try
-               End Sub)
+                   End Sub)
     End Sub
 
     <Fact>
     Public Sub F5_ConditionsNarrowTheSlips()
-        Ui.Run(Sub()
-                   Dim f = Screen.Open()
-                   Try
+        Screen.Use(Sub(f)
                        SampleRange(f)
                        Dim slips = Function() String.Join(",", Preview(f).Select(Function(p) TextList(p)(6)))
                        f.txt店舗From.Text = "2" : f.txt店舗To.Text = "2"
@@ -78,17 +71,12 @@ Public Class PreviewTests
                        Dim pages = Preview(f)
                        Assert.Equal("1003,1002", String.Join(",", pages.Select(Function(p) TextList(p)(6))))
                        Assert.Contains("さくら食品株式会社|御中", Texts(pages(0)))
-                   Finally
-                       f.Close()
-                   End Try
-               End Sub)
+                   End Sub)
     End Sub
 
     <Fact>
     Public Sub F5_ChecksTheSlipTypeAndThatDataMatches()
-        Ui.Run(Sub()
-                   Dim f = Screen.Open()
-                   Try
+        Screen.Use(Sub(f)
                        Dim message As String = Nothing
                        f.chk納品書.Checked = False
                        Ui.AnswerMessage(Sub(m) message = m)
@@ -102,10 +90,7 @@ Public Class PreviewTests
                        Assert.Equal("該当の売上データはありません。", message)
                        Assert.Equal("", f.lblMessage.Text)
                        Assert.Equal(Cursors.Default, f.Cursor)
-                   Finally
-                       f.Close()
-                   End Try
-               End Sub)
+                   End Sub)
     End Sub
 
 End Class

@@ -14,6 +14,18 @@ Public Module Screen
         Return f
     End Function
 
+    ''' <summary>Runs body on the forms thread with the screen open, and closes it afterwards.</summary>
+    Public Sub Use(ByVal body As Action(Of Global.H0509YS.H0509YS))
+        Ui.Run(Sub()
+                   Dim f = Open()
+                   Try
+                       body(f)
+                   Finally
+                       If Not f.IsDisposed Then f.Close()
+                   End Try
+               End Sub)
+    End Sub
+
     ''' <summary>Sets a box's text as typed and leaves it, so that it is validated.</summary>
     Public Sub Type(ByVal box As TextBox, ByVal text As String)
         box.Focus()

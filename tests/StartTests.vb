@@ -3,9 +3,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub Start_ShowsTheConditionScreenFromTheSettingsAndTheDatabase()
-        Ui.Run(Sub()
-                   Dim f = Screen.Open()
-                   Try
+        Screen.Use(Sub(f)
                        Assert.Equal("売上伝票印刷", f.lblTitle.Text)
                        Assert.Equal("H0509YS", f.lblProgramID.Text)
                        Assert.Equal({"1", "1", "1"}, {f.lblMyTenpoCD.Text, f.lblMyTanmatuCD.Text, f.lblMyTantoCD.Text})
@@ -21,10 +19,7 @@ Public Class StartTests
                        Assert.StartsWith("店舗コードを入力して下さい。", f.lblMessage.Text)
                        Assert.Same(f.txt店舗From, f.ActiveControl)
                        Assert.Equal(ConnectionState.Open, f.gobjCommDB.mcnnMate.State)
-                   Finally
-                       f.Close()
-                   End Try
-               End Sub)
+                   End Sub)
     End Sub
 
     <Fact>
