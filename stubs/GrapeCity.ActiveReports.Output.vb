@@ -61,8 +61,9 @@ Namespace GrapeCity.ActiveReports.Viewer.Win
             End Get
             Set(value As SectionDocument)
                 mDocument = value
-                For Each c As Control In Controls.Cast(Of Control)().ToList()
-                    c.Dispose()
+                For Each box In Controls.OfType(Of PictureBox)().ToList()
+                    box.Image.Dispose()
+                    box.Dispose()
                 Next
                 If value Is Nothing Then Return
                 Dim y As Integer = 10

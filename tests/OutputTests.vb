@@ -49,6 +49,15 @@ Public Class OutputTests
                    End Sub)
     End Sub
 
+    ''' <summary>The number of jobs that the printer PDF has completed.</summary>
+    Private Shared Function CompletedJobs() As Integer
+        Using p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("lpstat", "-W completed -o PDF") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim lines = p.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length
+            p.WaitForExit()
+            Return lines
+        End Using
+    End Function
+
     <Fact>
     Public Sub F6_PrintsToTheSetPrinterOrAsksForOne()
         Screen.Use(Sub(f)
@@ -64,18 +73,16 @@ Public Class OutputTests
                            Ui.Press(f.txt店舗From, Keys.F6)
                        Next
                        Assert.Equal(3, asked)
-                       ' The settings name the cups-pdf printer: no dialog, and its PDF lands in ~/PDF.
+                       ' The settings name the cups-pdf printer: no dialog, and CUPS completes the job.
                        f.gobjCommDB.Xml初期設定.Xmlプリンター = "PDF"
-                       Dim outFolder = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "PDF")
-                       Dim since = Date.Now.AddSeconds(-1)
+                       Dim before = CompletedJobs()
                        Ui.AnswerForm(isPrintDialog, Sub(d)
                                                         asked += 1
                                                         d.Close()
                                                     End Sub)
                        Ui.Press(f.txt店舗From, Keys.F6)
                        Assert.Equal(3, asked)
-                       Dim printed As Func(Of Boolean) = Function() Directory.Exists(outFolder) AndAlso
-                                                           Directory.GetFiles(outFolder).Any(Function(p) File.GetLastWriteTime(p) >= since)
+                       Dim printed As Func(Of Boolean) = Function() CompletedJobs() > before
                        Dim until = Date.Now.AddSeconds(30)
                        While Not printed() AndAlso Date.Now < until
                            Ui.Pump(500)
