@@ -68,6 +68,12 @@ Namespace GrapeCity.ActiveReports
             Dim headers = Sections.OfType(Of GroupHeader)().ToList()
             Dim footers = Sections.OfType(Of GroupFooter)().Reverse().ToList()
             Dim detail = Sections.OfType(Of Detail)().FirstOrDefault()
+            ' Closes the groups from the innermost out to level, with the last row of the group current.
+            Dim closeGroups = Sub(level As Integer)
+                                  For i As Integer = footers.Count - 1 To level Step -1
+                                      PrintSection(footers(i))
+                                  Next
+                              End Sub
             StartPage()
             For r As Integer = 0 To rows.Count - 1
                 Dim level As Integer = 0
@@ -75,10 +81,8 @@ Namespace GrapeCity.ActiveReports
                     Dim previous As DataRow = rows(r - 1), current As DataRow = rows(r)
                     level = headers.FindIndex(Function(h) Not Object.Equals(previous(h.DataField), current(h.DataField)))
                     If level < 0 Then level = headers.Count
-                    CurrentRow = rows(r - 1)
-                    For i As Integer = headers.Count - 1 To level Step -1
-                        If i < footers.Count Then PrintSection(footers(i))
-                    Next
+                    CurrentRow = previous
+                    closeGroups(level)
                 End If
                 CurrentRow = rows(r)
                 For i As Integer = level To headers.Count - 1
@@ -89,11 +93,7 @@ Namespace GrapeCity.ActiveReports
                 Next
                 If detail IsNot Nothing Then PrintSection(detail)
             Next
-            If rows.Count > 0 Then
-                For i As Integer = footers.Count - 1 To 0 Step -1
-                    PrintSection(footers(i))
-                Next
-            End If
+            If rows.Count > 0 Then closeGroups(0)
             CurrentRow = Nothing
         End Sub
 

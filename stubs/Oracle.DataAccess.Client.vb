@@ -70,9 +70,8 @@ Namespace Oracle.DataAccess.Client
             Return Build().ExecuteScalar()
         End Function
 
-
         ''' <summary>Turns "and X = B.COL(+)" conditions into LEFT JOIN ... ON clauses of table B.</summary>
-        Public Shared Function ToPostgres(ByVal sql As String) As String
+        Private Shared Function ToPostgres(ByVal sql As String) As String
             If Not sql.Contains("(+)") Then Return sql
             Dim onClauses As New Dictionary(Of String, List(Of String))(StringComparer.OrdinalIgnoreCase)
             Dim outer As New Regex("(\bwhere\s+|\band\s+)([\w.]+)\s*=\s*(\w+)\.(\w+)\s*\(\+\)", RegexOptions.IgnoreCase)
