@@ -1,14 +1,13 @@
 #!/bin/bash
-# Builds H0509YS and its tests and runs them under Mono (inside xvfb-run where there is no display),
-# against a freshly loaded sample database.
+# Builds H0509YS and its tests and runs them under Mono inside xvfb-run (a display of its own,
+# whatever DISPLAY says), against a freshly loaded sample database.
 set -e
 cd "$(dirname "$0")/.."
 bash stubs/db/setup.sh
 dotnet build tests/H0509YS.Tests.vbproj -c Release -nologo -v q -clp:ErrorsOnly
 cd tests/bin/Release/net48
 export MONO_IOMAP=all FONTCONFIG_FILE="$PWD/fonts.conf"
-run=(mono xunit.console.exe H0509YS.Tests.dll -noappdomain -parallel none)
-if [ -z "$DISPLAY" ]; then run=(xvfb-run -a -s "-screen 0 1280x1024x24" "${run[@]}"); fi
+run=(xvfb-run -a -s "-screen 0 1280x1024x24" mono xunit.console.exe H0509YS.Tests.dll -noappdomain -parallel none)
 set +e
 "${run[@]}" | tee /tmp/h0509ys-tests.log
 rc=${PIPESTATUS[0]}
