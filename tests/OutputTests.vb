@@ -64,22 +64,20 @@ Public Class OutputTests
                        PreviewTests.SampleRange(f)
                        Dim asked = 0
                        Dim isPrintDialog = Function(d As Form) d.GetType.Name = "DialogForm" AndAlso d.Text = "Print"
+                       Dim countAndClose As Action(Of Form) = Sub(d)
+                                                                  asked += 1
+                                                                  d.Close()
+                                                              End Sub
                        For Each printer In {"", "NON", "NO-SUCH-PRINTER"}
                            f.gobjCommDB.Xml初期設定.Xmlプリンター = printer
-                           Ui.AnswerForm(isPrintDialog, Sub(d)
-                                                            asked += 1
-                                                            d.Close()
-                                                        End Sub)
+                           Ui.AnswerForm(isPrintDialog, countAndClose)
                            Ui.Press(f.txt店舗From, Keys.F6)
                        Next
                        Assert.Equal(3, asked)
                        ' The settings name the cups-pdf printer: no dialog, and CUPS completes the job.
                        f.gobjCommDB.Xml初期設定.Xmlプリンター = "PDF"
                        Dim before = CompletedJobs()
-                       Ui.AnswerForm(isPrintDialog, Sub(d)
-                                                        asked += 1
-                                                        d.Close()
-                                                    End Sub)
+                       Ui.AnswerForm(isPrintDialog, countAndClose)
                        Ui.Press(f.txt店舗From, Keys.F6)
                        Assert.Equal(3, asked)
                        Dim printed As Func(Of Boolean) = Function() CompletedJobs() > before
