@@ -1,6 +1,6 @@
 ' Stand-in for the shared calendar dialog library FrmMCalendar, which can't be had here: a modal
 ' MonthCalendar that opens on its SelectionEnd, with the first day of the week from Ini週開始曜日
-' (0 Sunday .. 6 Saturday). Enter or double-click on a day picks it, Esc cancels.
+' (0 Sunday .. 6 Saturday). Enter or a click on a day (Mono's DateSelected) picks it, Esc cancels.
 Namespace FrmMCalendar
 
     Public Class mFrmMCalendar
@@ -26,7 +26,8 @@ Namespace FrmMCalendar
             MyBase.OnLoad(e)
             mblnOutFlag = False
             mclMCalender1.FirstDayOfWeek = CType((Ini週開始曜日 + 6) Mod 7, Day)
-            mclMCalender1.SelectionStart = mclMCalender1.SelectionEnd
+            ' SetDate also brings the day's month into view under Mono.
+            mclMCalender1.SetDate(mclMCalender1.SelectionEnd)
             ClientSize = mclMCalender1.Size
         End Sub
 
@@ -37,7 +38,7 @@ Namespace FrmMCalendar
             Close()
         End Sub
 
-        Private Sub mclMCalender1_DoubleClick(sender As Object, e As EventArgs) Handles mclMCalender1.DoubleClick
+        Private Sub mclMCalender1_DateSelected(sender As Object, e As DateRangeEventArgs) Handles mclMCalender1.DateSelected
             Pick()
         End Sub
 

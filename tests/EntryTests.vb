@@ -72,19 +72,25 @@ Public Class EntryTests
     Public Sub Calendar_OpensOnTheBoxDateAndWritesThePickedDay()
         Screen.Use(Sub(f)
                        f.txt日付From.Text = "2024/05/10"
-                       Dim opened As Date
+                       Dim opened, shown As Date
+                       ' A click on a day selects it and raises DateSelected, as the mouse does under Mono.
+                       Dim day = New Date(2024, 5, 20)
                        Ui.Answer(Of FrmMCalendar.mFrmMCalendar)(Sub(c)
                                                                    opened = c.mclMCalender1.SelectionStart
-                                                                   c.mclMCalender1.SetDate(New Date(2024, 5, 20))
-                                                                   c.Pick()
+                                                                   shown = c.mclMCalender1.GetDisplayRange(True).Start
+                                                                   c.mclMCalender1.SetDate(day)
+                                                                   Ui.Raise(c.mclMCalender1, "OnDateSelected", New DateRangeEventArgs(day, day))
+                                                                   If c.Visible Then c.Close()
                                                                End Sub)
                        f.txt日付From.Focus()
                        Ui.Press(f.txt日付From, Keys.Home)
                        Assert.Equal(New Date(2024, 5, 10), opened)
+                       Assert.Equal(New Date(2024, 5, 1), shown)
                        Assert.Equal("2024/05/20", f.txt日付From.Text)
-                       ' The ▼ beside the To date opens it too; cancel leaves the date.
+                       Assert.Same(f.txt日付To, f.ActiveControl)
+                       ' The ▼ beside the To date opens it too; Esc leaves the date.
                        Dim before = f.txt日付To.Text
-                       Ui.Answer(Of FrmMCalendar.mFrmMCalendar)(Sub(c) c.Close())
+                       Ui.Answer(Of FrmMCalendar.mFrmMCalendar)(Sub(c) Ui.Press(c, Keys.Escape))
                        Ui.Raise(f.cbo日付To, "OnClick")
                        Assert.Equal(before, f.txt日付To.Text)
                    End Sub)

@@ -87,9 +87,10 @@ Public Module Ui
         Pump(100)
     End Sub
 
-    ''' <summary>Raises a protected On... event method of a control.</summary>
-    Public Sub Raise(ByVal target As Control, ByVal method As String)
-        target.GetType.GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(target, {EventArgs.Empty})
+    ''' <summary>Raises a protected On... event method of a control, with args (none when left out).</summary>
+    Public Sub Raise(ByVal target As Control, ByVal method As String, Optional ByVal args As EventArgs = Nothing)
+        args = If(args, EventArgs.Empty)
+        target.GetType.GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType}, Nothing).Invoke(target, {args})
         Pump(100)
     End Sub
 
