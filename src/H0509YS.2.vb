@@ -404,7 +404,7 @@ Partial Public Class H0509YS
             For Each chrF As Char In strFuncBtn
                 Select Case chrF
                     Case "1"c : Me.btnFunc01.Visible = blnVisible : Me.lblFunc01.Visible = blnVisible
-                    Case "2"c : Me.btnFunc02.Visible = blnVisible : Me.lblFunc03.Visible = blnVisible
+                    Case "2"c : Me.btnFunc02.Visible = blnVisible : Me.lblFunc02.Visible = blnVisible
                     Case "3"c : Me.btnFunc03.Visible = blnVisible : Me.lblFunc03.Visible = blnVisible
                     Case "4"c : Me.btnFunc04.Visible = blnVisible : Me.lblFunc04.Visible = blnVisible
                     Case "5"c : Me.btnFunc05.Visible = blnVisible : Me.lblFunc05.Visible = blnVisible

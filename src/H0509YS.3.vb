@@ -293,6 +293,7 @@ Partial Public Class H0509YS
                 End If
             End If
         End With
+        frm.Dispose()
 
     End Function
 
@@ -459,7 +460,8 @@ Partial Public Class H0509YS
                         Me.ActiveControl = CType(sender, Control)
                         SelectNextControl(ActiveControl, True, True, True, True)
                     End If
-                    Return .mblnOutFlag
+                    ShowCalendar = .mblnOutFlag
+                    .Dispose()
                 End With
             Else
                 Return False

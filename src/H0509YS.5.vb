@@ -847,7 +847,7 @@ Partial Public Class H0509YS
                                 mtxtBoxFirst = Me.txtメーカーFrom
                                 flag = Me.txtメーカーFrom.TabIndex
                             End If
-                            If .mintToTxtFlag = 0 AndAlso flag > Me.txtメーカーTo.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso flag > Me.txtメーカーTo.TabIndex Then
                                 mtxtBoxFirst = Me.txtメーカーTo
                                 flag = Me.txtメーカーTo.TabIndex
                             End If
@@ -855,7 +855,7 @@ Partial Public Class H0509YS
                                 mtxtBoxLast = Me.txtメーカーFrom
                                 minIndexMax = Me.txtメーカーFrom.TabIndex
                             End If
-                            If .mintToTxtFlag = 0 AndAlso minIndexMax < Me.txtメーカーTo.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso minIndexMax < Me.txtメーカーTo.TabIndex Then
                                 mtxtBoxLast = Me.txtメーカーTo
                                 minIndexMax = Me.txtメーカーTo.TabIndex
                             End If

@@ -214,10 +214,11 @@ Partial Public Class H0509YS
             '----------------------------------------------
             '売上年月日ord最終入力売上日付を売上年月日Toにセット
             '----------------------------------------------
+            ' 99999999 stands for the latest date, today; any other value is the date itself.
             If intNum = 99999999 Then
-                txt日付To.Text = Format(intNum, "0000/00/00")
-            Else
                 txt日付To.Text = Today.ToString("yyyy/MM/dd")
+            Else
+                txt日付To.Text = Format(intNum, "0000/00/00")
             End If
 
         End If
@@ -466,15 +467,15 @@ Partial Public Class H0509YS
             'データセット
             If Not cbo1 Is Nothing Then
                 With cbo1
-                    ' Both combos get the same DataTable and sit in one form. They therefore share
-                    ' one binding position, so picking a row in one box moves the other box to the
-                    ' same row.
+                    ' Both combos get the same DataTable; the second has a binding context of its
+                    ' own, so picking a row in one box leaves the other box where it was.
                     .DataSource = dtbMaster
                     .DisplayMember = "NM"
                 End With
             End If
             If Not cbo2 Is Nothing Then
                 With cbo2
+                    .BindingContext = New BindingContext()
                     .DataSource = dtbMaster
                     .DisplayMember = "NM"
                 End With
@@ -525,6 +526,7 @@ Partial Public Class H0509YS
             End If
             If Not cbo2 Is Nothing Then
                 With cbo2
+                    .BindingContext = New BindingContext()
                     .DataSource = dtbMaster
                     .DisplayMember = "NM"
                 End With
@@ -571,6 +573,7 @@ Partial Public Class H0509YS
             End If
             If Not cbo2 Is Nothing Then
                 With cbo2
+                    .BindingContext = New BindingContext()
                     .DataSource = dtbMaster
                     .DisplayMember = "NM"
                 End With
@@ -645,11 +648,12 @@ Partial Public Class H0509YS
 
         Catch ex As Exception
             '例外エラー
-            gobjCommDB.psbログ出力ERR(mstrPGMID, strSQL, Nothing)
+            gobjCommDB.psbログ出力ERR(mstrPGMID, strSQL, ex)
             intMAX = -1
         End Try
         'リーダー破棄
         If drReader IsNot Nothing Then drReader.Close()
+        cmdSQL.Dispose()
         Return intMAX
     End Function
 #End Region

@@ -54,13 +54,20 @@ Namespace Oracle.DataAccess.Client
             Me.Connection = connection
         End Sub
 
+        ' The Npgsql command of the last run, freed by Dispose.
+        Private mBuilt As NpgsqlCommand
+
         Private Function Build() As NpgsqlCommand
-            Dim cmd As New NpgsqlCommand(ToPostgres(CommandText), Connection.Inner)
+            mBuilt = New NpgsqlCommand(ToPostgres(CommandText), Connection.Inner)
             For Each p In Parameters.Items
-                cmd.Parameters.AddWithValue(p.Key, p.Value)
+                mBuilt.Parameters.AddWithValue(p.Key, p.Value)
             Next
-            Return cmd
+            Return mBuilt
         End Function
+
+        Public Sub Dispose()
+            If mBuilt IsNot Nothing Then mBuilt.Dispose()
+        End Sub
 
         Public Function ExecuteReader() As OracleDataReader
             Return New OracleDataReader(Build().ExecuteReader())

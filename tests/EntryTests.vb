@@ -35,6 +35,8 @@ Public Class EntryTests
                        f.cbo得意先From.SelectedIndex = 2
                        Ui.Raise(f.cbo得意先From, "OnSelectionChangeCommitted")
                        Assert.Equal({"1003", "さくら食品株式会社"}, {f.txt得意先From.Text, f.lbl得意先NmFrom.Text})
+                       ' The To list keeps its own row.
+                       Assert.Equal(0, f.cbo得意先to.SelectedIndex)
                    End Sub)
     End Sub
 
@@ -129,22 +131,14 @@ Public Class EntryTests
 
     <Fact>
     Public Sub MonthRange_SetsTheDateRangeByTheClosingDay()
-        Dim ini = Path.Combine(Screen.Folder, "INI", "H0509YS_売上伝票印刷.xml")
-        Dim original = File.ReadAllBytes(ini)
-        Dim sjis = Text.Encoding.GetEncoding("Shift_JIS")
-        Dim copy = Text.RegularExpressions.Regex.Replace(sjis.GetString(original), "<Xml年月>[^<]*<", "<Xml年月>年月,1,0,200,480,6,0,0,,1,202404,202405,6,0,売上年月<")
-        File.WriteAllBytes(ini, sjis.GetBytes(copy))
-        Try
-            Screen.Use(Sub(f)
-                           Assert.True(f.txt年月From.Visible)
-                           Assert.Equal({"2024/04", "2024/05", "2024/04/01", "2024/05/31"}, {f.txt年月From.Text, f.txt年月To.Text, f.txt日付From.Text, f.txt日付To.Text})
-                           f.gudtSystmInfo.mintSIME = 20
-                           Ui.Press(f.txt店舗From, Keys.F3)
-                           Assert.Equal({"2024/03/21", "2024/05/20"}, {f.txt日付From.Text, f.txt日付To.Text})
-                       End Sub)
-        Finally
-            File.WriteAllBytes(ini, original)
-        End Try
+        Screen.UseWithRows({"<Xml年月>年月,1,0,200,480,6,0,0,,1,202404,202405,6,0,売上年月"},
+                           Sub(f)
+                               Assert.True(f.txt年月From.Visible)
+                               Assert.Equal({"2024/04", "2024/05", "2024/04/01", "2024/05/31"}, {f.txt年月From.Text, f.txt年月To.Text, f.txt日付From.Text, f.txt日付To.Text})
+                               f.gudtSystmInfo.mintSIME = 20
+                               Ui.Press(f.txt店舗From, Keys.F3)
+                               Assert.Equal({"2024/03/21", "2024/05/20"}, {f.txt日付From.Text, f.txt日付To.Text})
+                           End Sub)
     End Sub
 
     <Fact>

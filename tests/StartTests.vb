@@ -23,6 +23,19 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub Start_TakesASingleMakerBoxAsTheLastInputAndAFixedEndDate()
+        Screen.UseWithRows({"<Xmlメーカー>メーカー,1,0,200,480,6,0,0,,0,0,999999,6,0,メーカー", "<Xml日付>日付,1,0,200,180,2,0,0,,1,1,20240531,8,0,日付"},
+                           Sub(f)
+                               Assert.Equal("2024/05/31", f.txt日付To.Text)
+                               Assert.False(f.txtメーカーTo.Visible)
+                               ' Down stops at the last shown box.
+                               f.txtメーカーFrom.Focus()
+                               Ui.Press(f.txtメーカーFrom, Keys.Down)
+                               Assert.Same(f.txtメーカーFrom, f.ActiveControl)
+                           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub F1_ClosesAndWritesTheStaffSettingsBack()
         Ui.Run(Sub()
                    Dim f = Screen.Open()
