@@ -2,9 +2,9 @@ Imports System.Windows.Forms
 Imports MyLib
 Imports NnsTextBox
 Imports GrapeCity.ActiveReports.Document.Section
-Imports elTANTO  'NNST0005版（フォント）
-Imports elTENPO  'NNST0006版（フォント）
-Imports elTAXMF  'NNST0033版（フォント）
+Imports clsTANTO  'NNST0005版（フォント）
+Imports clsTENPO  'NNST0006版（フォント）
+Imports clsTAXMF  'NNST0033版（フォント）
 Imports System.ComponentModel
 Imports GrapeCity.ActiveReports.Document
 Imports GrapeCity.ActiveReports.Extensibility.Document
