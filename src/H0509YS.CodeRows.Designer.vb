@@ -5,7 +5,7 @@ Partial Class H0509YS
     'Windows フォーム デザイナーを使用して変更できます。  
     'コード エディターを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeCodeRows()
         '
         'txt品番to
         '

@@ -931,9 +931,9 @@ Partial Class H0509YS
         Me.txt品番to.Location = New System.Drawing.Point(112, 430)
         Me.txt品番to.MaxLength = 9
         Me.txt品番to.Name = "txt品番to"
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
+        Me.InitializeCodeRows()
+        Me.InitializeProductAndStoreRows()
+        Me.InitializeMonthRowsAndKeys()
+        Me.InitializeHeaderAndSlipTypes()
     End Sub
 End Class

@@ -5,7 +5,7 @@ Partial Class H0509YS
 #Disable Warning BC42105 ' 関数には、すべてのコード パスに値を返す return ステートメントがありません。
 #Disable Warning BC42105 ' 関数には、すべてのコード パスに値を返す return ステートメントがありません。
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeHeaderAndSlipTypes()
 
         '
         'btnFunc09

@@ -5,7 +5,7 @@ Partial Public Class H0509YS
     'Windows フォーム デザイナーを使用して変更できます。  
     'コード エディターを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeMonthRowsAndKeys()
         '
         'lblメーカーNmFrom
         '

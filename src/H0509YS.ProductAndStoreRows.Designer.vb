@@ -5,7 +5,7 @@ Partial Class H0509YS
     'Windows フォーム デザイナーを使用して変更できます。  
     'コード エディターを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeProductAndStoreRows()
         '
         'lbl得意先Note
         '
