@@ -38,7 +38,7 @@ Partial Class H0509YS
         Me.lbl品番から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl品番から.Location = New System.Drawing.Point(324, 432)
         Me.lbl品番から.Name = "lbl品番から"
-        Me.lbl品番から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl品番から.Size = New System.Drawing.Size(30, 28)
         Me.lbl品番から.TabIndex = 642
         Me.lbl品番から.Text = "～～"
         Me.lbl品番から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -169,7 +169,7 @@ Partial Class H0509YS
         Me.lblレジから.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblレジから.Location = New System.Drawing.Point(924, 484)
         Me.lblレジから.Name = "lblレジから"
-        Me.lblレジから.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lblレジから.Size = New System.Drawing.Size(30, 28)
         Me.lblレジから.TabIndex = 633
         Me.lblレジから.Text = "～～"
         Me.lblレジから.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -271,7 +271,7 @@ Partial Class H0509YS
         Me.lblレポートから.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblレポートから.Location = New System.Drawing.Point(924, 440)
         Me.lblレポートから.Name = "lblレポートから"
-        Me.lblレポートから.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lblレポートから.Size = New System.Drawing.Size(30, 28)
         Me.lblレポートから.TabIndex = 628
         Me.lblレポートから.Text = "～～"
         Me.lblレポートから.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -387,7 +387,7 @@ Partial Class H0509YS
         Me.lbl委託から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl委託から.Location = New System.Drawing.Point(924, 336)
         Me.lbl委託から.Name = "lbl委託から"
-        Me.lbl委託から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl委託から.Size = New System.Drawing.Size(30, 28)
         Me.lbl委託から.TabIndex = 622
         Me.lbl委託から.Text = "～～"
         Me.lbl委託から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -504,7 +504,7 @@ Partial Class H0509YS
         Me.lblクラスから.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblクラスから.Location = New System.Drawing.Point(924, 388)
         Me.lblクラスから.Name = "lblクラスから"
-        Me.lblクラスから.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lblクラスから.Size = New System.Drawing.Size(30, 28)
         Me.lblクラスから.TabIndex = 616
         Me.lblクラスから.Text = "～～"
         Me.lblクラスから.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -639,7 +639,7 @@ Partial Class H0509YS
         Me.lbl担当者から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl担当者から.Location = New System.Drawing.Point(924, 288)
         Me.lbl担当者から.Name = "lbl担当者から"
-        Me.lbl担当者から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl担当者から.Size = New System.Drawing.Size(30, 28)
         Me.lbl担当者から.TabIndex = 607
         Me.lbl担当者から.Text = "～～"
         Me.lbl担当者から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -802,7 +802,7 @@ Partial Class H0509YS
         Me.lbl得意先から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl得意先から.Location = New System.Drawing.Point(924, 240)
         Me.lbl得意先から.Name = "lbl得意先から"
-        Me.lbl得意先から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl得意先から.Size = New System.Drawing.Size(30, 28)
         Me.lbl得意先から.TabIndex = 600
         Me.lbl得意先から.Text = "～～"
         Me.lbl得意先から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft

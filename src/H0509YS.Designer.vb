@@ -322,7 +322,7 @@ Partial Class H0509YS
         Me.lbl年月日から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl年月日から.Location = New System.Drawing.Point(924, 92)
         Me.lbl年月日から.Name = "lbl年月日から"
-        Me.lbl年月日から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl年月日から.Size = New System.Drawing.Size(30, 28)
         Me.lbl年月日から.TabIndex = 680
         Me.lbl年月日から.Text = "～～"
         Me.lbl年月日から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -486,7 +486,7 @@ Partial Class H0509YS
         Me.lbl季節から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl季節から.Location = New System.Drawing.Point(924, 532)
         Me.lbl季節から.Name = "lbl季節から"
-        Me.lbl季節から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl季節から.Size = New System.Drawing.Size(30, 28)
         Me.lbl季節から.TabIndex = 669
         Me.lbl季節から.Text = "～～"
         Me.lbl季節から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -649,7 +649,7 @@ Partial Class H0509YS
         Me.lblサイズから.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblサイズから.Location = New System.Drawing.Point(324, 524)
         Me.lblサイズから.Name = "lblサイズから"
-        Me.lblサイズから.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lblサイズから.Size = New System.Drawing.Size(30, 28)
         Me.lblサイズから.TabIndex = 660
         Me.lblサイズから.Text = "～～"
         Me.lblサイズから.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -812,7 +812,7 @@ Partial Class H0509YS
         Me.lblカラーから.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblカラーから.Location = New System.Drawing.Point(324, 488)
         Me.lblカラーから.Name = "lblカラーから"
-        Me.lblカラーから.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lblカラーから.Size = New System.Drawing.Size(30, 28)
         Me.lblカラーから.TabIndex = 651
         Me.lblカラーから.Text = "～～"
         Me.lblカラーから.TextAlign = System.Drawing.ContentAlignment.MiddleLeft

@@ -20,7 +20,7 @@ Partial Class H0509YS
         Me.btnFunc07.ForeColor = System.Drawing.Color.DeepPink
         Me.btnFunc07.Location = New System.Drawing.Point(504, 60)
         Me.btnFunc07.Name = "btnFunc07"
-        Me.btnFunc07.Size = New System.Drawing.Size(84, C_品番T)
+        Me.btnFunc07.Size = New System.Drawing.Size(84, 32)
         Me.btnFunc07.TabIndex = 0
         Me.btnFunc07.TabStop = False
         Me.btnFunc07.Tag = "7"
@@ -35,7 +35,7 @@ Partial Class H0509YS
         Me.btnFunc05.ForeColor = System.Drawing.Color.Green
         Me.btnFunc05.Location = New System.Drawing.Point(336, 60)
         Me.btnFunc05.Name = "btnFunc05"
-        Me.btnFunc05.Size = New System.Drawing.Size(84, C_品番T)
+        Me.btnFunc05.Size = New System.Drawing.Size(84, 32)
         Me.btnFunc05.TabIndex = 0
         Me.btnFunc05.TabStop = False
         Me.btnFunc05.Tag = "5"
@@ -49,7 +49,7 @@ Partial Class H0509YS
         Me.btnFunc04.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.btnFunc04.Location = New System.Drawing.Point(252, 60)
         Me.btnFunc04.Name = "btnFunc04"
-        Me.btnFunc04.Size = New System.Drawing.Size(84, C_品番T)
+        Me.btnFunc04.Size = New System.Drawing.Size(84, 32)
         Me.btnFunc04.TabIndex = 0
         Me.btnFunc04.TabStop = False
         Me.btnFunc04.Tag = "4"
@@ -65,7 +65,7 @@ Partial Class H0509YS
         Me.btnFunc01.ForeColor = System.Drawing.Color.Black
         Me.btnFunc01.Location = New System.Drawing.Point(4, 60)
         Me.btnFunc01.Name = "btnFunc01"
-        Me.btnFunc01.Size = New System.Drawing.Size(80, C_品番T)
+        Me.btnFunc01.Size = New System.Drawing.Size(80, 32)
         Me.btnFunc01.TabIndex = 0
         Me.btnFunc01.TabStop = False
         Me.btnFunc01.Tag = "1"
@@ -79,7 +79,7 @@ Partial Class H0509YS
         Me.btnFunc02.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.btnFunc02.Location = New System.Drawing.Point(84, 60)
         Me.btnFunc02.Name = "btnFunc02"
-        Me.btnFunc02.Size = New System.Drawing.Size(84, C_品番T)
+        Me.btnFunc02.Size = New System.Drawing.Size(84, 32)
         Me.btnFunc02.TabIndex = 0
         Me.btnFunc02.TabStop = False
         Me.btnFunc02.Tag = "2"
@@ -95,7 +95,7 @@ Partial Class H0509YS
         Me.btnFunc03.ForeColor = System.Drawing.Color.Red
         Me.btnFunc03.Location = New System.Drawing.Point(168, 60)
         Me.btnFunc03.Name = "btnFunc03"
-        Me.btnFunc03.Size = New System.Drawing.Size(84, C_品番T)
+        Me.btnFunc03.Size = New System.Drawing.Size(84, 32)
         Me.btnFunc03.TabIndex = 0
         Me.btnFunc03.TabStop = False
         Me.btnFunc03.Tag = "3"
@@ -109,7 +109,7 @@ Partial Class H0509YS
         Me.lblFunc01.BackColor = System.Drawing.Color.Silver
         Me.lblFunc01.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblFunc01.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblFunc01.Location = New System.Drawing.Point(4, C_年月日T)
+        Me.lblFunc01.Location = New System.Drawing.Point(4, 40)
         Me.lblFunc01.Name = "lblFunc01"
         Me.lblFunc01.Size = New System.Drawing.Size(78, 20)
         Me.lblFunc01.TabIndex = 4
@@ -172,7 +172,7 @@ Partial Class H0509YS
         Me.lblMyTenpoCD.AutoSize = True
         Me.lblMyTenpoCD.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblMyTenpoCD.ForeColor = System.Drawing.Color.Red
-        Me.lblMyTenpoCD.Location = New System.Drawing.Point(944, C_クラスT)
+        Me.lblMyTenpoCD.Location = New System.Drawing.Point(944, 24)
         Me.lblMyTenpoCD.Name = "lblMyTenpoCD"
         Me.lblMyTenpoCD.Size = New System.Drawing.Size(47, 15)
         Me.lblMyTenpoCD.TabIndex = 9
@@ -184,7 +184,7 @@ Partial Class H0509YS
         Me.lblMyTanmatuCD.AutoSize = True
         Me.lblMyTanmatuCD.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblMyTanmatuCD.ForeColor = System.Drawing.Color.Red
-        Me.lblMyTanmatuCD.Location = New System.Drawing.Point(944, C_年月日T)
+        Me.lblMyTanmatuCD.Location = New System.Drawing.Point(944, 40)
         Me.lblMyTanmatuCD.Name = "lblMyTanmatuCD"
         Me.lblMyTanmatuCD.Size = New System.Drawing.Size(47, 15)
         Me.lblMyTanmatuCD.TabIndex = 8
@@ -217,7 +217,7 @@ Partial Class H0509YS
         '
         Me.lblMyTanmatu.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblMyTanmatu.ForeColor = System.Drawing.Color.Red
-        Me.lblMyTanmatu.Location = New System.Drawing.Point(868, C_年月日T)
+        Me.lblMyTanmatu.Location = New System.Drawing.Point(868, 40)
         Me.lblMyTanmatu.Name = "lblMyTanmatu"
         Me.lblMyTanmatu.Size = New System.Drawing.Size(77, 13)
         Me.lblMyTanmatu.TabIndex = 5
@@ -227,7 +227,7 @@ Partial Class H0509YS
         '
         Me.lblMyTenpo.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblMyTenpo.ForeColor = System.Drawing.Color.Red
-        Me.lblMyTenpo.Location = New System.Drawing.Point(868, C_クラスT)
+        Me.lblMyTenpo.Location = New System.Drawing.Point(868, 24)
         Me.lblMyTenpo.Name = "lblMyTenpo"
         Me.lblMyTenpo.Size = New System.Drawing.Size(77, 13)
         Me.lblMyTenpo.TabIndex = 4
@@ -249,7 +249,7 @@ Partial Class H0509YS
         Me.lblVersion.AutoSize = True
         Me.lblVersion.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblVersion.ForeColor = System.Drawing.Color.DarkGreen
-        Me.lblVersion.Location = New System.Drawing.Point(C_クラスT, 20)
+        Me.lblVersion.Location = New System.Drawing.Point(24, 20)
         Me.lblVersion.Name = "lblVersion"
         Me.lblVersion.Size = New System.Drawing.Size(103, 15)
         Me.lblVersion.TabIndex = 2
@@ -274,7 +274,7 @@ Partial Class H0509YS
         Me.lblTitle.ForeColor = System.Drawing.Color.White
         Me.lblTitle.Location = New System.Drawing.Point(300, 20)
         Me.lblTitle.Name = "lblTitle"
-        Me.lblTitle.Size = New System.Drawing.Size(440, C_年月日T)
+        Me.lblTitle.Size = New System.Drawing.Size(440, 40)
         Me.lblTitle.TabIndex = 0
         Me.lblTitle.Text = "納品書 受領書  印 刷"
         Me.lblTitle.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -303,9 +303,9 @@ Partial Class H0509YS
         '
         Me.chk受領書.AutoSize = True
         Me.chk受領書.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.chk受領書.Location = New System.Drawing.Point(312, C_品番T)
+        Me.chk受領書.Location = New System.Drawing.Point(312, 32)
         Me.chk受領書.Name = "chk受領書"
-        Me.chk受領書.Size = New System.Drawing.Size(85, C_クラスF)
+        Me.chk受領書.Size = New System.Drawing.Size(85, 23)
         Me.chk受領書.TabIndex = 1
         Me.chk受領書.Text = "受領書"
         Me.chk受領書.UseVisualStyleBackColor = True
@@ -316,9 +316,9 @@ Partial Class H0509YS
         Me.chk納品書.Checked = True
         Me.chk納品書.CheckState = System.Windows.Forms.CheckState.Checked
         Me.chk納品書.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.chk納品書.Location = New System.Drawing.Point(C_サイズT, C_品番T)
+        Me.chk納品書.Location = New System.Drawing.Point(36, 32)
         Me.chk納品書.Name = "chk納品書"
-        Me.chk納品書.Size = New System.Drawing.Size(85, C_クラスF)
+        Me.chk納品書.Size = New System.Drawing.Size(85, 23)
         Me.chk納品書.TabIndex = 0
         Me.chk納品書.Text = "納品書"
         Me.chk納品書.UseVisualStyleBackColor = True
@@ -327,9 +327,9 @@ Partial Class H0509YS
         '
         Me.chk控え.AutoSize = True
         Me.chk控え.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.chk控え.Location = New System.Drawing.Point(C_Left_A, C_品番T)
+        Me.chk控え.Location = New System.Drawing.Point(152, 32)
         Me.chk控え.Name = "chk控え"
-        Me.chk控え.Size = New System.Drawing.Size(124, C_クラスF)
+        Me.chk控え.Size = New System.Drawing.Size(124, 23)
         Me.chk控え.TabIndex = 2
         Me.chk控え.Text = "納品書（控）"
         Me.chk控え.UseVisualStyleBackColor = True

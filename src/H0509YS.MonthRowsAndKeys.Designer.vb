@@ -28,7 +28,7 @@ Partial Public Class H0509YS
         Me.lblメーカーから.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblメーカーから.Location = New System.Drawing.Point(324, 383)
         Me.lblメーカーから.Name = "lblメーカーから"
-        Me.lblメーカーから.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lblメーカーから.Size = New System.Drawing.Size(30, 28)
         Me.lblメーカーから.TabIndex = 575
         Me.lblメーカーから.Text = "～"
         Me.lblメーカーから.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -142,7 +142,7 @@ Partial Public Class H0509YS
         Me.lbl仕入先NmTo.Location = New System.Drawing.Point(356, 348)
         Me.lbl仕入先NmTo.Name = "lbl仕入先NmTo"
         Me.lbl仕入先NmTo.Size = New System.Drawing.Size(202, 20)
-        Me.lbl仕入先NmTo.TabIndex = C_Left_E
+        Me.lbl仕入先NmTo.TabIndex = 570
         Me.lbl仕入先NmTo.Text = "　"
         Me.lbl仕入先NmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
         Me.lbl仕入先NmTo.Visible = False
@@ -168,9 +168,9 @@ Partial Public Class H0509YS
         Me.lbl仕入先から.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl仕入先から.Enabled = False
         Me.lbl仕入先から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl仕入先から.Location = New System.Drawing.Point(324, C_Left_B)
+        Me.lbl仕入先から.Location = New System.Drawing.Point(324, 335)
         Me.lbl仕入先から.Name = "lbl仕入先から"
-        Me.lbl仕入先から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl仕入先から.Size = New System.Drawing.Size(30, 28)
         Me.lbl仕入先から.TabIndex = 568
         Me.lbl仕入先から.Text = "～"
         Me.lbl仕入先から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -209,7 +209,7 @@ Partial Public Class H0509YS
         Me.lbl仕入先.BackColor = System.Drawing.Color.Transparent
         Me.lbl仕入先.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl仕入先.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl仕入先.Location = New System.Drawing.Point(-32, C_Left_B)
+        Me.lbl仕入先.Location = New System.Drawing.Point(-32, 335)
         Me.lbl仕入先.Name = "lbl仕入先"
         Me.lbl仕入先.Size = New System.Drawing.Size(150, 28)
         Me.lbl仕入先.TabIndex = 567
@@ -222,7 +222,7 @@ Partial Public Class H0509YS
         '
         Me.txt仕入先From.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt仕入先From.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txt仕入先From.Location = New System.Drawing.Point(120, C_Left_B)
+        Me.txt仕入先From.Location = New System.Drawing.Point(120, 335)
         Me.txt仕入先From.MaxLength = 4
         Me.txt仕入先From.Name = "txt仕入先From"
         Me.txt仕入先From.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMBER_ONLY
@@ -253,7 +253,7 @@ Partial Public Class H0509YS
         Me.cbo仕入先from.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cbo仕入先from.FormattingEnabled = True
         Me.cbo仕入先from.IntegralHeight = False
-        Me.cbo仕入先from.Location = New System.Drawing.Point(304, C_Left_B)
+        Me.cbo仕入先from.Location = New System.Drawing.Point(304, 335)
         Me.cbo仕入先from.Name = "cbo仕入先from"
         Me.cbo仕入先from.Size = New System.Drawing.Size(20, 28)
         Me.cbo仕入先from.TabIndex = 571
@@ -296,7 +296,7 @@ Partial Public Class H0509YS
         Me.lbl日付から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl日付から.Location = New System.Drawing.Point(324, 140)
         Me.lbl日付から.Name = "lbl日付から"
-        Me.lbl日付から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl日付から.Size = New System.Drawing.Size(30, 28)
         Me.lbl日付から.TabIndex = 581
         Me.lbl日付から.Text = "～～"
         Me.lbl日付から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -353,7 +353,7 @@ Partial Public Class H0509YS
         Me.lbl日付NmTo.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl日付NmTo.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl日付NmTo.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lbl日付NmTo.Location = New System.Drawing.Point(356, C_Left_A)
+        Me.lbl日付NmTo.Location = New System.Drawing.Point(356, 152)
         Me.lbl日付NmTo.Name = "lbl日付NmTo"
         Me.lbl日付NmTo.Size = New System.Drawing.Size(202, 20)
         Me.lbl日付NmTo.TabIndex = 583
@@ -414,7 +414,7 @@ Partial Public Class H0509YS
         Me.lbl年月から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl年月から.Location = New System.Drawing.Point(924, 140)
         Me.lbl年月から.Name = "lbl年月から"
-        Me.lbl年月から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl年月から.Size = New System.Drawing.Size(30, 28)
         Me.lbl年月から.TabIndex = 587
         Me.lbl年月から.Text = "～～"
         Me.lbl年月から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -557,7 +557,7 @@ Partial Public Class H0509YS
         Me.txt部門Free.Anchor = System.Windows.Forms.AnchorStyles.Right
         Me.txt部門Free.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt部門Free.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txt部門Free.Location = New System.Drawing.Point(C_担当者変更, C_Left_B)
+        Me.txt部門Free.Location = New System.Drawing.Point(91, 335)
         Me.txt部門Free.MaxLength = 9
         Me.txt部門Free.Name = "txt部門Free"
         Me.txt部門Free.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NUMBER_ONLY
@@ -655,7 +655,7 @@ Partial Public Class H0509YS
         Me.lblFunc10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblFunc10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.lblFunc10.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblFunc10.Location = New System.Drawing.Point(756, C_年月日T)
+        Me.lblFunc10.Location = New System.Drawing.Point(756, 40)
         Me.lblFunc10.Name = "lblFunc10"
         Me.lblFunc10.Size = New System.Drawing.Size(78, 20)
         Me.lblFunc10.TabIndex = 1010
@@ -668,7 +668,7 @@ Partial Public Class H0509YS
         Me.btnFunc10.ForeColor = System.Drawing.Color.Red
         Me.btnFunc10.Location = New System.Drawing.Point(756, 60)
         Me.btnFunc10.Name = "btnFunc10"
-        Me.btnFunc10.Size = New System.Drawing.Size(84, C_品番T)
+        Me.btnFunc10.Size = New System.Drawing.Size(84, 32)
         Me.btnFunc10.TabIndex = 1009
         Me.btnFunc10.TabStop = False
         Me.btnFunc10.Tag = "9"
@@ -683,7 +683,7 @@ Partial Public Class H0509YS
         Me.lblFunc06.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblFunc06.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.lblFunc06.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblFunc06.Location = New System.Drawing.Point(420, C_年月日T)
+        Me.lblFunc06.Location = New System.Drawing.Point(420, 40)
         Me.lblFunc06.Name = "lblFunc06"
         Me.lblFunc06.Size = New System.Drawing.Size(78, 20)
         Me.lblFunc06.TabIndex = 1008
@@ -696,7 +696,7 @@ Partial Public Class H0509YS
         Me.btnFunc06.ForeColor = System.Drawing.Color.DarkOrange
         Me.btnFunc06.Location = New System.Drawing.Point(420, 60)
         Me.btnFunc06.Name = "btnFunc06"
-        Me.btnFunc06.Size = New System.Drawing.Size(84, C_品番T)
+        Me.btnFunc06.Size = New System.Drawing.Size(84, 32)
         Me.btnFunc06.TabIndex = 1007
         Me.btnFunc06.TabStop = False
         Me.btnFunc06.Tag = "5"
@@ -710,7 +710,7 @@ Partial Public Class H0509YS
         Me.lblFunc12.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblFunc12.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.lblFunc12.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblFunc12.Location = New System.Drawing.Point(924, C_年月日T)
+        Me.lblFunc12.Location = New System.Drawing.Point(924, 40)
         Me.lblFunc12.Name = "lblFunc12"
         Me.lblFunc12.Size = New System.Drawing.Size(78, 20)
         Me.lblFunc12.TabIndex = 1006
@@ -723,7 +723,7 @@ Partial Public Class H0509YS
         Me.btnFunc12.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
         Me.btnFunc12.Location = New System.Drawing.Point(924, 60)
         Me.btnFunc12.Name = "btnFunc12"
-        Me.btnFunc12.Size = New System.Drawing.Size(84, C_品番T)
+        Me.btnFunc12.Size = New System.Drawing.Size(84, 32)
         Me.btnFunc12.TabIndex = 1005
         Me.btnFunc12.TabStop = False
         Me.btnFunc12.Tag = "12"
@@ -738,7 +738,7 @@ Partial Public Class H0509YS
         Me.btnFunc08.ForeColor = System.Drawing.Color.Blue
         Me.btnFunc08.Location = New System.Drawing.Point(588, 60)
         Me.btnFunc08.Name = "btnFunc08"
-        Me.btnFunc08.Size = New System.Drawing.Size(84, C_品番T)
+        Me.btnFunc08.Size = New System.Drawing.Size(84, 32)
         Me.btnFunc08.TabIndex = 1004
         Me.btnFunc08.TabStop = False
         Me.btnFunc08.Tag = "1"
@@ -753,7 +753,7 @@ Partial Public Class H0509YS
         Me.lblFunc08.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblFunc08.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.lblFunc08.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblFunc08.Location = New System.Drawing.Point(588, C_年月日T)
+        Me.lblFunc08.Location = New System.Drawing.Point(588, 40)
         Me.lblFunc08.Name = "lblFunc08"
         Me.lblFunc08.Size = New System.Drawing.Size(78, 20)
         Me.lblFunc08.TabIndex = 1003
@@ -780,7 +780,7 @@ Partial Public Class H0509YS
         Me.lblFunc09.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblFunc09.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.lblFunc09.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblFunc09.Location = New System.Drawing.Point(672, C_年月日T)
+        Me.lblFunc09.Location = New System.Drawing.Point(672, 40)
         Me.lblFunc09.Name = "lblFunc09"
         Me.lblFunc09.Size = New System.Drawing.Size(78, 20)
         Me.lblFunc09.TabIndex = 1001
@@ -793,7 +793,7 @@ Partial Public Class H0509YS
         Me.lblFunc07.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblFunc07.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.lblFunc07.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblFunc07.Location = New System.Drawing.Point(504, C_年月日T)
+        Me.lblFunc07.Location = New System.Drawing.Point(504, 40)
         Me.lblFunc07.Name = "lblFunc07"
         Me.lblFunc07.Size = New System.Drawing.Size(78, 20)
         Me.lblFunc07.TabIndex = 1000
@@ -814,7 +814,7 @@ Partial Public Class H0509YS
         Me.lblFunc11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblFunc11.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.lblFunc11.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblFunc11.Location = New System.Drawing.Point(840, C_年月日T)
+        Me.lblFunc11.Location = New System.Drawing.Point(840, 40)
         Me.lblFunc11.Name = "lblFunc11"
         Me.lblFunc11.Size = New System.Drawing.Size(78, 20)
         Me.lblFunc11.TabIndex = 25
@@ -827,7 +827,7 @@ Partial Public Class H0509YS
         Me.lblFunc05.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblFunc05.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.lblFunc05.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblFunc05.Location = New System.Drawing.Point(336, C_年月日T)
+        Me.lblFunc05.Location = New System.Drawing.Point(336, 40)
         Me.lblFunc05.Name = "lblFunc05"
         Me.lblFunc05.Size = New System.Drawing.Size(78, 20)
         Me.lblFunc05.TabIndex = 19
@@ -840,7 +840,7 @@ Partial Public Class H0509YS
         Me.lblFunc04.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblFunc04.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.lblFunc04.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblFunc04.Location = New System.Drawing.Point(252, C_年月日T)
+        Me.lblFunc04.Location = New System.Drawing.Point(252, 40)
         Me.lblFunc04.Name = "lblFunc04"
         Me.lblFunc04.Size = New System.Drawing.Size(78, 20)
         Me.lblFunc04.TabIndex = 18
@@ -854,7 +854,7 @@ Partial Public Class H0509YS
         Me.lblFunc03.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblFunc03.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.lblFunc03.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblFunc03.Location = New System.Drawing.Point(168, C_年月日T)
+        Me.lblFunc03.Location = New System.Drawing.Point(168, 40)
         Me.lblFunc03.Name = "lblFunc03"
         Me.lblFunc03.Size = New System.Drawing.Size(78, 20)
         Me.lblFunc03.TabIndex = 17
@@ -867,7 +867,7 @@ Partial Public Class H0509YS
         Me.lblFunc02.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblFunc02.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.lblFunc02.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblFunc02.Location = New System.Drawing.Point(84, C_年月日T)
+        Me.lblFunc02.Location = New System.Drawing.Point(84, 40)
         Me.lblFunc02.Name = "lblFunc02"
         Me.lblFunc02.Size = New System.Drawing.Size(78, 20)
         Me.lblFunc02.TabIndex = 16
@@ -881,7 +881,7 @@ Partial Public Class H0509YS
         Me.btnFunc11.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
         Me.btnFunc11.Location = New System.Drawing.Point(840, 60)
         Me.btnFunc11.Name = "btnFunc11"
-        Me.btnFunc11.Size = New System.Drawing.Size(84, C_品番T)
+        Me.btnFunc11.Size = New System.Drawing.Size(84, 32)
         Me.btnFunc11.TabIndex = 0
         Me.btnFunc11.TabStop = False
         Me.btnFunc11.Tag = "11"
@@ -896,7 +896,7 @@ Partial Public Class H0509YS
         Me.btnFunc09.ForeColor = System.Drawing.Color.Red
         Me.btnFunc09.Location = New System.Drawing.Point(672, 60)
         Me.btnFunc09.Name = "btnFunc09"
-        Me.btnFunc09.Size = New System.Drawing.Size(84, C_品番T)
+        Me.btnFunc09.Size = New System.Drawing.Size(84, 32)
         Me.btnFunc09.TabIndex = 0
         Me.btnFunc09.TabStop = False
         Me.btnFunc09.Tag = "9"

@@ -103,7 +103,7 @@ Partial Class H0509YS
         Me.lbl商品から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl商品から.Location = New System.Drawing.Point(924, 188)
         Me.lbl商品から.Name = "lbl商品から"
-        Me.lbl商品から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl商品から.Size = New System.Drawing.Size(30, 28)
         Me.lbl商品から.TabIndex = 593
         Me.lbl商品から.Text = "～～"
         Me.lbl商品から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -423,7 +423,7 @@ Partial Class H0509YS
         Me.lbl日付NmFrom.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl日付NmFrom.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl日付NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lbl日付NmFrom.Location = New System.Drawing.Point(120, C_Left_A)
+        Me.lbl日付NmFrom.Location = New System.Drawing.Point(120, 152)
         Me.lbl日付NmFrom.Name = "lbl日付NmFrom"
         Me.lbl日付NmFrom.Size = New System.Drawing.Size(202, 20)
         Me.lbl日付NmFrom.TabIndex = 544
@@ -439,7 +439,7 @@ Partial Class H0509YS
         Me.lbl部門から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl部門から.Location = New System.Drawing.Point(324, 287)
         Me.lbl部門から.Name = "lbl部門から"
-        Me.lbl部門から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl部門から.Size = New System.Drawing.Size(30, 28)
         Me.lbl部門から.TabIndex = 542
         Me.lbl部門から.Text = "～"
         Me.lbl部門から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -453,7 +453,7 @@ Partial Class H0509YS
         Me.lbl分類から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl分類から.Location = New System.Drawing.Point(324, 239)
         Me.lbl分類から.Name = "lbl分類から"
-        Me.lbl分類から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl分類から.Size = New System.Drawing.Size(30, 28)
         Me.lbl分類から.TabIndex = 540
         Me.lbl分類から.Text = "～"
         Me.lbl分類から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -467,7 +467,7 @@ Partial Class H0509YS
         Me.lbl大分類から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl大分類から.Location = New System.Drawing.Point(324, 190)
         Me.lbl大分類から.Name = "lbl大分類から"
-        Me.lbl大分類から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl大分類から.Size = New System.Drawing.Size(30, 28)
         Me.lbl大分類から.TabIndex = 539
         Me.lbl大分類から.Text = "～"
         Me.lbl大分類から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -479,9 +479,9 @@ Partial Class H0509YS
         Me.lbl店舗から.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl店舗から.Enabled = False
         Me.lbl店舗から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl店舗から.Location = New System.Drawing.Point(324, C_担当者変更)
+        Me.lbl店舗から.Location = New System.Drawing.Point(324, 91)
         Me.lbl店舗から.Name = "lbl店舗から"
-        Me.lbl店舗から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl店舗から.Size = New System.Drawing.Size(30, 28)
         Me.lbl店舗から.TabIndex = 541
         Me.lbl店舗から.Text = "～～"
         Me.lbl店舗から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -774,7 +774,7 @@ Partial Class H0509YS
         Me.lbl店舗.BackColor = System.Drawing.Color.Transparent
         Me.lbl店舗.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl店舗.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl店舗.Location = New System.Drawing.Point(-28, C_担当者変更)
+        Me.lbl店舗.Location = New System.Drawing.Point(-28, 91)
         Me.lbl店舗.Name = "lbl店舗"
         Me.lbl店舗.Size = New System.Drawing.Size(150, 28)
         Me.lbl店舗.TabIndex = 509
@@ -786,7 +786,7 @@ Partial Class H0509YS
         '
         Me.txt店舗From.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt店舗From.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txt店舗From.Location = New System.Drawing.Point(120, C_担当者変更)
+        Me.txt店舗From.Location = New System.Drawing.Point(120, 91)
         Me.txt店舗From.MaxLength = 5
         Me.txt店舗From.Name = "txt店舗From"
         Me.txt店舗From.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.All_Char
@@ -859,7 +859,7 @@ Partial Class H0509YS
         Me.cbo店舗From.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cbo店舗From.FormattingEnabled = True
         Me.cbo店舗From.IntegralHeight = False
-        Me.cbo店舗From.Location = New System.Drawing.Point(304, C_担当者変更)
+        Me.cbo店舗From.Location = New System.Drawing.Point(304, 91)
         Me.cbo店舗From.Name = "cbo店舗From"
         Me.cbo店舗From.Size = New System.Drawing.Size(20, 28)
         Me.cbo店舗From.TabIndex = 553
