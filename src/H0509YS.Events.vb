@@ -452,7 +452,7 @@ Partial Public Class H0509YS
         ' When there are zero rows, Nothing is returned without a message box. Callers then only
         ' reset the cursor, progress bar and message.
         If dt.Rows.Count > 0 Then
-            ProgressBar1.Value = C_カラー名称T
+            ProgressBar1.Value = 50
             rpt = New rptNorretra
             With rpt
                 .gobjCommDB = gobjCommDB
@@ -485,7 +485,7 @@ Partial Public Class H0509YS
         ' for code 21 (status 1), 22 (status 2) or 20 (anything else).
         If intRcd = 0 Then
             With gobjCommDB
-                If .FncGET_MSG(C_レジF, C_レジF) = True Then
+                If .FncGET_MSG(29, 29) = True Then
                     lblMessage.Text = .mstrMsg_1
                 End If
             End With
@@ -494,13 +494,13 @@ Partial Public Class H0509YS
         Else
             If intRcd = 1 Then
                 With gobjCommDB
-                    If .FncGET_MSG(C_担当者F, C_担当者F) = True Then
+                    If .FncGET_MSG(21, 21) = True Then
                         lblMessage.Text = .mstrMsg_1
                     End If
                 End With
             ElseIf intRcd = 2 Then
                 With gobjCommDB
-                    If .FncGET_MSG(C_担当者T, C_担当者T) = True Then
+                    If .FncGET_MSG(22, 22) = True Then
                         lblMessage.Text = .mstrMsg_1
                     End If
                 End With

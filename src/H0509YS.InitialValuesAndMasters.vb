@@ -38,7 +38,7 @@ Partial Public Class H0509YS
                 ' not shown.
                 lbl店舗NmFrom.Left = .mintPosX + C_Left_A
                 lbl店舗NmFrom.Width = 438
-                lbl店舗NmFrom.Height = C_カラー名称T
+                lbl店舗NmFrom.Height = 50
                 lbl店舗NmFrom.TextAlign = ContentAlignment.TopLeft
                 lbl店舗NmFrom.Visible = True
             End If
@@ -59,7 +59,7 @@ Partial Public Class H0509YS
             lbl部門NmFrom.Top = .mintPosY
             lbl部門NmFrom.Left = .mintPosX + C_Left_A
             lbl部門NmFrom.Width = 438
-            lbl部門NmFrom.Height = C_カラー名称T
+            lbl部門NmFrom.Height = 50
             lbl部門NmFrom.TextAlign = ContentAlignment.TopLeft
             lbl部門NmFrom.Visible = True
             ' The department item alone also enables its free text box and puts it in the tab
@@ -84,7 +84,7 @@ Partial Public Class H0509YS
             lbl仕入先NmFrom.Top = .mintPosY
             lbl仕入先NmFrom.Left = .mintPosX + C_Left_A
             lbl仕入先NmFrom.Width = 438
-            lbl仕入先NmFrom.Height = C_カラー名称T
+            lbl仕入先NmFrom.Height = 50
             lbl仕入先NmFrom.TextAlign = ContentAlignment.TopLeft
             lbl仕入先NmFrom.Visible = True
         End With
@@ -104,7 +104,7 @@ Partial Public Class H0509YS
             lblメーカーNmFrom.Top = .mintPosY
             lblメーカーNmFrom.Left = .mintPosX + C_Left_A
             lblメーカーNmFrom.Width = 438
-            lblメーカーNmFrom.Height = C_カラー名称T
+            lblメーカーNmFrom.Height = 50
             lblメーカーNmFrom.TextAlign = ContentAlignment.TopLeft
             lblメーカーNmFrom.Visible = True
         End With
@@ -123,7 +123,7 @@ Partial Public Class H0509YS
             lbl季節NmFrom.Top = .mintPosY
             lbl季節NmFrom.Left = .mintPosX + C_Left_A
             lbl季節NmFrom.Width = 438
-            lbl季節NmFrom.Height = C_カラー名称T
+            lbl季節NmFrom.Height = 50
             lbl季節NmFrom.TextAlign = ContentAlignment.TopLeft
             lbl季節NmFrom.Visible = True
         End With
@@ -550,7 +550,7 @@ Partial Public Class H0509YS
             dtbMaster.Columns.Add("NM", System.Type.GetType("System.String"))
         End If
         ''名称SQL作成
-        If C_担当者変更 <= intMain And intMain <= 93 Then
+        If 91 <= intMain And intMain <= 93 Then
             sbtSQL.Append(" select NVL(SUB, 0) as CD, NVL(NM2,' ') as NM")
 
         Else

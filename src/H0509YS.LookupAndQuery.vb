@@ -75,23 +75,23 @@ Partial Public Class H0509YS
                 dtb = gdtbMaker
             Case "txt得意先From"
                 lblNM = lbl得意先NmFrom
-                intMaster = C_得意先T
+                intMaster = 20
                 dtb = gdtbKmf
                 lblNMTo = lbl得意先NmTo
                 txtCopyTo = txt得意先To
             Case "txt得意先To"
                 lblNM = lbl得意先NmTo
-                intMaster = C_得意先T
+                intMaster = 20
                 dtb = gdtbKmf
             Case "txtクラスFrom"
                 lblNM = lblクラスNmFrom
-                intMaster = C_クラスF
+                intMaster = 23
                 dtb = gdtbClass
                 lblNMTo = lblクラスNmTo
                 txtCopyTo = txtクラスTo
             Case "txtクラスTo"
                 lblNM = lblクラスNmTo
-                intMaster = C_クラスF
+                intMaster = 23
                 dtb = gdtbClass
             ' Report and item codes have no master here: intMaster stays 0, so no name lookup is
             ' done, but the From value can still be copied to To.
@@ -113,13 +113,13 @@ Partial Public Class H0509YS
                 dtb = gdtbTanto
             Case "txt品番From"
                 lblNM = lbl品番NmFrom
-                intMaster = C_レジT
+                intMaster = 30
                 dtb = gdtbHinban
                 lblNMTo = lbl品番NmTo
                 txtCopyTo = txt品番to
             Case "txt品番To"
                 lblNM = lbl品番NmTo
-                intMaster = C_レジT
+                intMaster = 30
                 dtb = gdtbHinban
             Case "txtカラーFrom"
                 lblNM = lblカラーNmFrom
