@@ -19,7 +19,7 @@ Partial Public Class H0509YS
     Private Sub Sub画面項目セット店舗_Sub()
         ' Flags 10 and 11 take the store from the delivery destination. The code inputs and the To
         ' name are hidden, and only the From name label is shown at this item's position.
-        With gudt項目Data(1)
+        With gudt項目Data(C_店舗)
             '1：指定有り 
             '3：納品伝票No有り 
             '10:納品先から抽出 
@@ -49,7 +49,7 @@ Partial Public Class H0509YS
     ''' </summary>
     Private Sub Sub画面項目セット部門_Sub()
         '項目設定
-        With gudt項目Data(6)
+        With gudt項目Data(C_部門)
             '入力域を非表示にする
             txt部門From.Visible = False
             cbo部門From.Visible = False
@@ -74,7 +74,7 @@ Partial Public Class H0509YS
     ''' </summary>
     Private Sub Sub画面項目セット仕入先_Sub()
         '項目設定
-        With gudt項目Data(7)
+        With gudt項目Data(C_仕入先)
             '入力域を非表示にする
             txt仕入先From.Visible = False
             cbo仕入先from.Visible = False
@@ -94,7 +94,7 @@ Partial Public Class H0509YS
     ''' </summary>
     Private Sub Sub画面項目セットメーカー_Sub()
         '項目設定
-        With gudt項目Data(8)
+        With gudt項目Data(C_メーカー)
             '入力域を非表示にする
             txtメーカーFrom.Visible = False
             cboメーカーFrom.Visible = False
@@ -112,7 +112,7 @@ Partial Public Class H0509YS
 
     Private Sub Sub画面項目セット季節_Sub()
         '項目設定
-        With gudt項目Data(19)
+        With gudt項目Data(C_季節)
             '入力域を非表示にする
             txt季節From.Visible = False
             cbo季節From.Visible = False
@@ -142,16 +142,16 @@ Partial Public Class H0509YS
         '****************************************
         '店舗Ｆｒｏｍの初期値
         '****************************************
-        If gudt項目Data(1).mintFlag > 0 Then
+        If gudt項目Data(C_店舗).mintFlag > 0 Then
 
             ' 99999 means no fixed store. Then only flags 1, 10 and 11 take the item defaults, and
             ' other flags leave the fields as they are. Any other value fills both From and To
             ' with that store.
             If gintIni処理店舗 = 99999 Then
                 '((１)指定有り　(10)納品先から抽出)
-                If gudt項目Data(1).mintFlag = 1 Or gudt項目Data(1).mintFlag = 10 Or gudt項目Data(1).mintFlag = 11 Then
-                    txt店舗From.Text = gudt項目Data(1).mlngInitFrom
-                    txt店舗To.Text = gudt項目Data(1).mlngInitTo
+                If gudt項目Data(C_店舗).mintFlag = 1 Or gudt項目Data(C_店舗).mintFlag = 10 Or gudt項目Data(C_店舗).mintFlag = 11 Then
+                    txt店舗From.Text = gudt項目Data(C_店舗).mlngInitFrom
+                    txt店舗To.Text = gudt項目Data(C_店舗).mlngInitTo
                     ' CInt throws if the text is empty or not numeric.
                     lbl店舗NmFrom.Text = fncGetNM_MyTable(gdtbTenpo, CInt(txt店舗From.Text))
                     lbl店舗NmTo.Text = fncGetNM_MyTable(gdtbTenpo, CInt(txt店舗To.Text))
@@ -167,36 +167,36 @@ Partial Public Class H0509YS
         '請求年月ord請求締日ord売上年月日ｆｒｏｍの初期値
         '----------------------------------------
         'パラメータテーブルより　日付/年月ord請求締日ord売上年月日を設定
-        If CInt(gudt項目Data(2).mlngInitFrom) = 0 Then
+        If CInt(gudt項目Data(C_年月).mlngInitFrom) = 0 Then
             ' 0 means the current month is used.
             txt年月From.Text = Now.ToString("yyyy/MM")
         Else
             ' The number is shown with a slash before the last two digits, e.g. 123456 becomes
             ' "1234/56".
-            txt年月From.Text = Format(CInt(gudt項目Data(2).mlngInitFrom), "0000/00")
+            txt年月From.Text = Format(CInt(gudt項目Data(C_年月).mlngInitFrom), "0000/00")
         End If
         '----------------------------------------
         '請求年月ord請求締日ord売上年月日Toの初期値
         '----------------------------------------
-        If CInt(gudt項目Data(2).mlngInitTo) = 999999 Then
+        If CInt(gudt項目Data(C_年月).mlngInitTo) = 999999 Then
             '最終／９９９９９９を最終処理月より設定
             txt年月To.Text = Now.ToString("yyyy/MM")
         Else
-            txt年月To.Text = Format(CInt(gudt項目Data(2).mlngInitTo), "0000/00")
+            txt年月To.Text = Format(CInt(gudt項目Data(C_年月).mlngInitTo), "0000/00")
         End If
         '日付管理クラスに会社情報をセットする
         gobj日付管理.mint週開始 = gintIni週開始曜日    '週開始曜日
         gobj日付管理.mint期首 = gudtSystmInfo.mintHAJIME    '会計期首
         gobj日付管理.mint締日 = gudtSystmInfo.mintSIME    '日付月度締日
-        If gudt項目Data(2).mintFlag = 1 Then
+        If gudt項目Data(C_年月).mintFlag = 1 Then
             Call subSYyyyMm_To_SDate()
             ' With mintToTxtFlag 0, To is forced to the same month as From before the end date is
             ' worked out.
-            If gudt項目Data(2).mintToTxtFlag = 0 Then txt年月To.Text = txt年月From.Text
+            If gudt項目Data(C_年月).mintToTxtFlag = 0 Then txt年月To.Text = txt年月From.Text
             Call subEYyyyMm_To_EDate()
         Else
             '売上日付管理クラスに売上日付ord年月日売上処理第１からの会社情報をセットする
-            intNum = CInt(gudt項目Data(3).mlngInitFrom)
+            intNum = CInt(gudt項目Data(C_日付).mlngInitFrom)
             ' Values 1 to 7 start from the first day of a month (intNum - 1) months back. For
             ' example, 1 gives this month and 3 gives two months back. Any other value starts from
             ' today.
@@ -210,7 +210,7 @@ Partial Public Class H0509YS
                 txt日付From.Text = Today.ToString("yyyy/MM/dd")
             End If
 
-            intNum = CInt(gudt項目Data(3).mlngInitTo)
+            intNum = CInt(gudt項目Data(C_日付).mlngInitTo)
             '----------------------------------------------
             '売上年月日ord最終入力売上日付を売上年月日Toにセット
             '----------------------------------------------
@@ -227,114 +227,114 @@ Partial Public Class H0509YS
         If blnShown = True Then Exit Sub
 
         '大分類
-        txt大分類From.Text = gudt項目Data(4).mlngInitFrom
-        txt大分類To.Text = gudt項目Data(4).mlngInitTo
+        txt大分類From.Text = gudt項目Data(C_大分).mlngInitFrom
+        txt大分類To.Text = gudt項目Data(C_大分).mlngInitTo
         '分類
-        txt分類From.Text = gudt項目Data(5).mlngInitFrom
-        txt分類To.Text = gudt項目Data(5).mlngInitTo
+        txt分類From.Text = gudt項目Data(C_分類).mlngInitFrom
+        txt分類To.Text = gudt項目Data(C_分類).mlngInitTo
 
         '部門
-        txt部門From.Text = gudt項目Data(6).mlngInitFrom
-        txt部門To.Text = gudt項目Data(6).mlngInitTo
+        txt部門From.Text = gudt項目Data(C_部門).mlngInitFrom
+        txt部門To.Text = gudt項目Data(C_部門).mlngInitTo
 
         '仕入先
-        txt仕入先From.Text = gudt項目Data(7).mlngInitFrom
-        txt仕入先To.Text = gudt項目Data(7).mlngInitTo
+        txt仕入先From.Text = gudt項目Data(C_仕入先).mlngInitFrom
+        txt仕入先To.Text = gudt項目Data(C_仕入先).mlngInitTo
 
         'メーカー
-        txtメーカーFrom.Text = gudt項目Data(8).mlngInitFrom
-        txtメーカーTo.Text = gudt項目Data(8).mlngInitTo
+        txtメーカーFrom.Text = gudt項目Data(C_メーカー).mlngInitFrom
+        txtメーカーTo.Text = gudt項目Data(C_メーカー).mlngInitTo
 
         '商品
-        txt商品From.Text = gudt項目Data(9).mlngInitFrom
-        txt商品To.Text = gudt項目Data(9).mlngInitTo
+        txt商品From.Text = gudt項目Data(C_商品).mlngInitFrom
+        txt商品To.Text = gudt項目Data(C_商品).mlngInitTo
 
         '得意先
-        txt得意先From.Text = gudt項目Data(10).mlngInitFrom
-        txt得意先To.Text = gudt項目Data(10).mlngInitTo
+        txt得意先From.Text = gudt項目Data(C_得意先).mlngInitFrom
+        txt得意先To.Text = gudt項目Data(C_得意先).mlngInitTo
 
         '担当者
-        txt担当者From.Text = gudt項目Data(11).mlngInitFrom
-        txt担当者To.Text = gudt項目Data(11).mlngInitTo
+        txt担当者From.Text = gudt項目Data(C_担当者).mlngInitFrom
+        txt担当者To.Text = gudt項目Data(C_担当者).mlngInitTo
 
         'クラス
-        txtクラスFrom.Text = gudt項目Data(12).mlngInitFrom
-        txtクラスTo.Text = gudt項目Data(12).mlngInitTo
+        txtクラスFrom.Text = gudt項目Data(C_クラス).mlngInitFrom
+        txtクラスTo.Text = gudt項目Data(C_クラス).mlngInitTo
 
-        txt委託From.Text = gudt項目Data(13).mlngInitFrom
-        txt委託To.Text = gudt項目Data(13).mlngInitTo
+        txt委託From.Text = gudt項目Data(C_委託).mlngInitFrom
+        txt委託To.Text = gudt項目Data(C_委託).mlngInitTo
 
-        txtレポートFrom.Text = gudt項目Data(14).mlngInitFrom
-        txtレポートTo.Text = gudt項目Data(14).mlngInitTo
+        txtレポートFrom.Text = gudt項目Data(C_レポート).mlngInitFrom
+        txtレポートTo.Text = gudt項目Data(C_レポート).mlngInitTo
 
-        txtレジFrom.Text = gudt項目Data(15).mlngInitFrom
-        txtレジTo.Text = gudt項目Data(15).mlngInitTo
+        txtレジFrom.Text = gudt項目Data(C_レジ).mlngInitFrom
+        txtレジTo.Text = gudt項目Data(C_レジ).mlngInitTo
 
         '品番
-        txt品番From.Text = gudt項目Data(16).mstrInitFrom
-        txt品番to.Text = gudt項目Data(16).mstrInitTo
+        txt品番From.Text = gudt項目Data(C_品番).mstrInitFrom
+        txt品番to.Text = gudt項目Data(C_品番).mstrInitTo
 
         'カラー
-        txtカラーFrom.Text = gudt項目Data(17).mlngInitFrom
-        txtカラーTo.Text = gudt項目Data(17).mlngInitTo
+        txtカラーFrom.Text = gudt項目Data(C_カラー).mlngInitFrom
+        txtカラーTo.Text = gudt項目Data(C_カラー).mlngInitTo
 
         'サイズ
-        txtサイズFrom.Text = gudt項目Data(18).mlngInitFrom
-        txtサイズTo.Text = gudt項目Data(18).mlngInitTo
+        txtサイズFrom.Text = gudt項目Data(C_サイズ).mlngInitFrom
+        txtサイズTo.Text = gudt項目Data(C_サイズ).mlngInitTo
         '季節
-        txt季節From.Text = gudt項目Data(19).mlngInitFrom
-        txt季節To.Text = gudt項目Data(19).mlngInitTo
+        txt季節From.Text = gudt項目Data(C_季節).mlngInitFrom
+        txt季節To.Text = gudt項目Data(C_季節).mlngInitTo
         '売上日付
-        txt年月日From.Text = Format(CInt(gudt項目Data(20).mlngInitFrom), "0000/00/00")
-        txt年月日To.Text = Format(CInt(gudt項目Data(20).mlngInitTo), "0000/00/00")
+        txt年月日From.Text = Format(CInt(gudt項目Data(C_年月日).mlngInitFrom), "0000/00/00")
+        txt年月日To.Text = Format(CInt(gudt項目Data(C_年月日).mlngInitTo), "0000/00/00")
         '-------------------------------------------------
         'ＣＯＮＴＲＯＬのコードに対する名称をセットする
         '-------------------------------------------------
         '大分類
-        If gudt項目Data(4).mintFlag = 1 Then
+        If gudt項目Data(C_大分).mintFlag = 1 Then
             '指定があるもの
             '名称処理
             lbl大分類NmFrom.Text = fncGetNM_MyTable(gdtbDbnri, CInt(txt大分類From.Text))
             lbl大分類NmTo.Text = fncGetNM_MyTable(gdtbDbnri, CInt(txt大分類To.Text))
         End If
         '分類
-        If gudt項目Data(5).mintFlag = 1 Then
+        If gudt項目Data(C_分類).mintFlag = 1 Then
             '名称処理
             lbl分類NmFrom.Text = fncGetNM_MyTable(gdtbBunri, CInt(txt分類From.Text))
             lbl分類NmTo.Text = fncGetNM_MyTable(gdtbBunri, CInt(txt分類To.Text))
         End If
         '部門
-        If gudt項目Data(6).mintFlag = 1 Then
+        If gudt項目Data(C_部門).mintFlag = 1 Then
             '名称処理
             lbl部門NmFrom.Text = fncGetNM_MyTable(gdtbBumon, CInt(txt部門From.Text))
             lbl部門NmTo.Text = fncGetNM_MyTable(gdtbBumon, CInt(txt部門To.Text))
         End If
         '仕入先
-        If gudt項目Data(7).mintFlag = 1 Then
+        If gudt項目Data(C_仕入先).mintFlag = 1 Then
             '名称処理
             lbl仕入先NmFrom.Text = fncGetNM_MyTable(gdtbSiire, CInt(txt仕入先From.Text))
             lbl仕入先NmTo.Text = fncGetNM_MyTable(gdtbSiire, CInt(txt仕入先To.Text))
         End If
         'メーカー
-        If gudt項目Data(8).mintFlag = 1 Then
+        If gudt項目Data(C_メーカー).mintFlag = 1 Then
             '名称処理
             lblメーカーNmFrom.Text = fncGetNM_MyTable(gdtbMaker, CInt(txtメーカーFrom.Text))
             lblメーカーNmTo.Text = fncGetNM_MyTable(gdtbMaker, CInt(txtメーカーTo.Text))
         End If
         '得意先
-        If gudt項目Data(10).mintFlag = 1 Then
+        If gudt項目Data(C_得意先).mintFlag = 1 Then
             '名称処理
             lbl得意先NmFrom.Text = fncGetNM_MyTable(gdtbKmf, CLng(txt得意先From.Text))
             lbl得意先NmTo.Text = fncGetNM_MyTable(gdtbKmf, CLng(txt得意先To.Text))
         End If
         '担当者
-        If gudt項目Data(11).mintFlag = 1 Then
+        If gudt項目Data(C_担当者).mintFlag = 1 Then
             '名称処理
             lbl担当者NmFrom.Text = fncGetNM_MyTable(gdtbTanto, CLng(txt担当者From.Text))
             lbl担当者NmTo.Text = fncGetNM_MyTable(gdtbTanto, CLng(txt担当者To.Text))
         End If
         'クラス
-        If gudt項目Data(12).mintFlag = 1 Then
+        If gudt項目Data(C_クラス).mintFlag = 1 Then
             '名称処理
             lblクラスNmFrom.Text = fncGetNM_MyTable(gdtbClass, CLng(txtクラスFrom.Text))
             lblクラスNmTo.Text = fncGetNM_MyTable(gdtbClass, CLng(txtクラスTo.Text))
@@ -344,14 +344,14 @@ Partial Public Class H0509YS
         lbl品番NmTo.Text = ""
 
         'カラー
-        If gudt項目Data.Length > 25 AndAlso gudt項目Data(25).mintFlag = 1 Then
-            txtカラーFrom.Text = gudt項目Data(25).mstrInitFrom
-            txtカラーTo.Text = gudt項目Data(25).mstrInitTo
+        If gudt項目Data.Length > C_カラー名称 AndAlso gudt項目Data(C_カラー名称).mintFlag = 1 Then
+            txtカラーFrom.Text = gudt項目Data(C_カラー名称).mstrInitFrom
+            txtカラーTo.Text = gudt項目Data(C_カラー名称).mstrInitTo
         End If
         'サイズ
-        If gudt項目Data.Length > 26 AndAlso gudt項目Data(26).mintFlag = 1 Then
-            txtサイズFrom.Text = gudt項目Data(26).mstrInitFrom
-            txtサイズTo.Text = gudt項目Data(26).mstrInitTo
+        If gudt項目Data.Length > C_サイズ名称 AndAlso gudt項目Data(C_サイズ名称).mintFlag = 1 Then
+            txtサイズFrom.Text = gudt項目Data(C_サイズ名称).mstrInitFrom
+            txtサイズTo.Text = gudt項目Data(C_サイズ名称).mstrInitTo
         End If
 
 
@@ -406,8 +406,8 @@ Partial Public Class H0509YS
 
             ' A mintHome above 1300 picks the SNAME MAIN from its last two digits, e.g. 1312 gives
             ' 12. Otherwise MAIN 8 is used.
-            If 1300 < gudt項目Data(17).mintHome Then
-                intMain_Kcl = gudt項目Data(17).mintHome Mod 100
+            If 1300 < gudt項目Data(C_カラー).mintHome Then
+                intMain_Kcl = gudt項目Data(C_カラー).mintHome Mod 100
             End If
             Call SetMasterFromSNAME(intMain_Kcl, gdtbColor, cboカラーFrom, cboカラーTo)
         End If
@@ -416,8 +416,8 @@ Partial Public Class H0509YS
             Dim intMain_Kcl As Integer = 6
 
             ' Same rule as colour, with MAIN 6 as the default.
-            If 1300 < gudt項目Data(18).mintHome Then
-                intMain_Kcl = gudt項目Data(18).mintHome Mod 100
+            If 1300 < gudt項目Data(C_サイズ).mintHome Then
+                intMain_Kcl = gudt項目Data(C_サイズ).mintHome Mod 100
             End If
             Call SetMasterFromSNAME(intMain_Kcl, gdtbSize, cboサイズFrom, cboサイズTo)
         End If
@@ -426,8 +426,8 @@ Partial Public Class H0509YS
             Dim intMain_Kcl As Integer = 3
 
             ' Same rule as colour, with MAIN 3 as the default.
-            If 1300 < gudt項目Data(19).mintHome Then
-                intMain_Kcl = gudt項目Data(19).mintHome Mod 100
+            If 1300 < gudt項目Data(C_季節).mintHome Then
+                intMain_Kcl = gudt項目Data(C_季節).mintHome Mod 100
             End If
             Call SetMasterFromSNAME(intMain_Kcl, gdtbKisetu, cbo季節From, cbo季節To)
         End If

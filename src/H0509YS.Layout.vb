@@ -59,7 +59,7 @@ Partial Public Class H0509YS
                 ' gudt項目Data moves settings onto the wrong row. Tab order comes from mintIndex,
                 ' not from position.
                 Select Case MinIndex
-                    Case 1 '店舗
+                    Case C_店舗
                         ' A zero mintFlag leaves the row's controls as they already are. Nothing
                         ' in this method hides a control that was shown before.
                         If .mintFlag <> 0 Then
@@ -202,7 +202,7 @@ Partial Public Class H0509YS
                         End If
                     ' The year-month row shows its picker whenever mintFlag is nonzero. A single
                     ' value starts at the current month, not at the configured default.
-                    Case 2 '年月
+                    Case C_年月
                         If .mintFlag <> 0 Then
                             lbl年月.Text = .mstrName
                             ' Same two-slot rule as the other rows: mintIndex 2 gives From 3 and
@@ -309,7 +309,7 @@ Partial Public Class H0509YS
 
                     ' The date row takes its defaults from the table in both range and single
                     ' modes.
-                    Case 3 '日付
+                    Case C_日付
                         If .mintFlag <> 0 Then
                             lbl日付.Text = .mstrName
                             txt日付From.TabIndex = (.mintIndex * 2) - 1 'TabInedex設定
@@ -402,7 +402,7 @@ Partial Public Class H0509YS
                     ' Rows 4 and 5 always show From, its picker and, for a range, the To side
                     ' whenever mintFlag is nonzero. They have no delegated path, so mintFlag 2
                     ' behaves like 1 for layout.
-                    Case 4 '大分類
+                    Case C_大分
                         If .mintFlag <> 0 Then
                             lbl大分類.Text = .mstrName
                             Me.txt大分類From.TabIndex = (.mintIndex * 2) - 1 'TabInedex設定
@@ -490,7 +490,7 @@ Partial Public Class H0509YS
 
                     ' Same layout and defaults as row 4. Only the controls and the default digits
                     ' differ.
-                    Case 5 '分類
+                    Case C_分類
                         If .mintFlag <> 0 Then
                             lbl分類.Text = .mstrName
                             Me.txt分類From.TabIndex = (.mintIndex * 2) - 1 'TabInedex設定
@@ -575,7 +575,7 @@ Partial Public Class H0509YS
                     ' Rows 6, 7, 8 and 19 treat mintFlag 1 and other nonzero values differently.
                     ' The label and positions are always set, but the inputs are shown here only
                     ' for flag 1.
-                    Case 6 '部門
+                    Case C_部門
                         If .mintFlag <> 0 Then
                             lbl部門.Text = .mstrName
                             ' From and To use the row's two slots, and the free-entry box shares
@@ -678,7 +678,7 @@ Partial Public Class H0509YS
                         End If
 
                     ' Follows the same flag 1 versus delegated split as row 6.
-                    Case 7 '仕入先
+                    Case C_仕入先
                         If .mintFlag <> 0 Then
                             lbl仕入先.Text = .mstrName
                             Me.txt仕入先From.TabIndex = (.mintIndex * 2) - 1 'TabInedex設定
@@ -769,7 +769,7 @@ Partial Public Class H0509YS
                         End If
 
                     ' Follows the same flag 1 versus delegated split as rows 6 and 7.
-                    Case 8 'メーカー
+                    Case C_メーカー
                         If .mintFlag <> 0 Then
                             lblメーカー.Text = .mstrName
                             Me.txtメーカーFrom.TabIndex = (.mintIndex * 2) - 1 'TabInedex設定
@@ -863,7 +863,7 @@ Partial Public Class H0509YS
 
                     ' The item row shows its From box and picker whenever mintFlag is nonzero. It
                     ' has no delegated path.
-                    Case 9
+                    Case C_商品
                         If .mintFlag <> 0 Then
                             lbl商品.Text = .mstrName
                             Me.txt商品From.TabIndex = (.mintIndex * 2) - 1 'TabInedex設定
@@ -952,7 +952,7 @@ Partial Public Class H0509YS
 
                     ' Row 10 follows the same layout as the item row, and its default text uses
                     ' the same thirteen-place pattern.
-                    Case 10
+                    Case C_得意先
                         If .mintFlag <> 0 Then
                             lbl得意先.Text = .mstrName
                             Me.txt得意先From.TabIndex = (.mintIndex * 2) - 1 'TabInedex設定
@@ -1040,7 +1040,7 @@ Partial Public Class H0509YS
 
                     ' Row 11 has no delegated path: any nonzero mintFlag shows From and its
                     ' picker.
-                    Case 11 '担当者
+                    Case C_担当者
                         If .mintFlag <> 0 Then
                             lbl担当者.Text = .mstrName
                             Me.txt担当者From.TabIndex = (.mintIndex * 2) - 1 'TabInedex設定
@@ -1126,7 +1126,7 @@ Partial Public Class H0509YS
 
                     ' Row 12 has the same structure as row 11: picker combos, name labels and a
                     ' note line.
-                    Case 12 'クラス
+                    Case C_クラス
                         If .mintFlag <> 0 Then
                             lblクラス.Text = .mstrName
                             Me.txtクラスFrom.TabIndex = (.mintIndex * 2) - 1 'TabInedex設定
@@ -1210,7 +1210,7 @@ Partial Public Class H0509YS
 
                     ' Rows 13 and 14 have no picker combos and no name labels. Only the label, the
                     ' boxes, the range marker and the note are placed.
-                    Case 13 '委託
+                    Case C_委託
                         If .mintFlag <> 0 Then
                             lbl委託.Text = .mstrName
                             Me.txt委託From.TabIndex = (.mintIndex * 2) - 1 'TabInedex設定
@@ -1282,7 +1282,7 @@ Partial Public Class H0509YS
 
                     ' Row 14 is laid out like row 13: no pickers, no name labels, only the note
                     ' line.
-                    Case 14 'レポート
+                    Case C_レポート
                         If .mintFlag <> 0 Then
                             lblレポート.Text = .mstrName
                             Me.txtレポートFrom.TabIndex = (.mintIndex * 2) - 1 'TabInedex設定
@@ -1349,7 +1349,7 @@ Partial Public Class H0509YS
                         End If
 
                     ' Row 15 has name labels and a note line but no picker combos.
-                    Case 15 'レジ
+                    Case C_レジ
                         If .mintFlag <> 0 Then
                             lblレジ.Text = .mstrName
                             Me.txtレジFrom.TabIndex = (.mintIndex * 2) - 1 'TabInedex設定
@@ -1429,7 +1429,7 @@ Partial Public Class H0509YS
 
                     ' Row 16's defaults are fixed text, not values from the table. Its To box is
                     ' named txt品番to, and the tracking below uses that control.
-                    Case 16 '品番
+                    Case C_品番
                         If .mintFlag <> 0 Then
                             lbl品番.Text = .mstrName
                             Me.txt品番From.TabIndex = (.mintIndex * 2) - 1 'TabInedex設定
@@ -1519,7 +1519,7 @@ Partial Public Class H0509YS
 
                     ' Rows 17 and 18 show From and its picker whenever mintFlag is nonzero, with
                     ' no delegated path.
-                    Case 17 'カラー
+                    Case C_カラー
                         If .mintFlag <> 0 Then
                             lblカラー.Text = .mstrName
                             Me.txtカラーFrom.TabIndex = (.mintIndex * 2) - 1 'TabInedex設定
@@ -1603,7 +1603,7 @@ Partial Public Class H0509YS
                         End If
 
                     ' Same structure and defaults pattern as row 17.
-                    Case 18 'サイズ
+                    Case C_サイズ
                         If .mintFlag <> 0 Then
                             lblサイズ.Text = .mstrName
                             Me.txtサイズFrom.TabIndex = (.mintIndex * 2) - 1 'TabInedex設定
@@ -1686,7 +1686,7 @@ Partial Public Class H0509YS
                         End If
 
                     ' Follows the same flag 1 versus delegated split as rows 6, 7 and 8.
-                    Case 19 '季節
+                    Case C_季節
                         If .mintFlag <> 0 Then
                             lbl季節.Text = .mstrName
                             Me.txt季節From.TabIndex = (.mintIndex * 2) - 1 'TabInedex設定
@@ -1779,7 +1779,7 @@ Partial Public Class H0509YS
 
                     ' The year-month-day row always shows its picker. A range uses the table
                     ' defaults, while a single value uses today's date.
-                    Case 20 '年月日
+                    Case C_年月日
                         If .mintFlag <> 0 Then
                             lbl年月日.Text = .mstrName
                             txt年月日From.TabIndex = (.mintIndex * 2) - 1 'TabInedex設定

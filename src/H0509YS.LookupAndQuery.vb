@@ -130,16 +130,16 @@ Partial Public Class H0509YS
                 ' The sub code defaults to 8 and is replaced by the last two digits of mintHome
                 ' when it is over 1300, e.g. 1312 gives 12; 1300 itself keeps the default.
                 intMasterSub = 8
-                If gudt項目Data(17).mintHome > 1300 Then
-                    intMasterSub = gudt項目Data(17).mintHome Mod 100
+                If gudt項目Data(C_カラー).mintHome > 1300 Then
+                    intMasterSub = gudt項目Data(C_カラー).mintHome Mod 100
                 End If
             Case "txtカラーTo"
                 lblNM = lblカラーNmTo
                 intMaster = 13
                 dtb = gdtbColor
                 intMasterSub = 8
-                If gudt項目Data(17).mintHome > 1300 Then
-                    intMasterSub = gudt項目Data(17).mintHome Mod 100
+                If gudt項目Data(C_カラー).mintHome > 1300 Then
+                    intMasterSub = gudt項目Data(C_カラー).mintHome Mod 100
                 End If
             Case "txtサイズFrom"
                 lblNM = lblサイズNmFrom
@@ -148,16 +148,16 @@ Partial Public Class H0509YS
                 lblNMTo = lblサイズNmTo
                 txtCopyTo = txtサイズTo
                 intMasterSub = 6
-                If gudt項目Data(18).mintHome > 1300 Then
-                    intMasterSub = gudt項目Data(18).mintHome Mod 100
+                If gudt項目Data(C_サイズ).mintHome > 1300 Then
+                    intMasterSub = gudt項目Data(C_サイズ).mintHome Mod 100
                 End If
             Case "txtサイズTo"
                 lblNM = lblサイズNmTo
                 intMaster = 13
                 dtb = gdtbSize
                 intMasterSub = 6
-                If gudt項目Data(18).mintHome > 1300 Then
-                    intMasterSub = gudt項目Data(18).mintHome Mod 100
+                If gudt項目Data(C_サイズ).mintHome > 1300 Then
+                    intMasterSub = gudt項目Data(C_サイズ).mintHome Mod 100
                 End If
             Case "txt季節From"
                 lblNM = lbl季節NmFrom
@@ -166,16 +166,16 @@ Partial Public Class H0509YS
                 lblNMTo = lbl季節NmTo
                 txtCopyTo = txt季節To
                 intMasterSub = 3
-                If gudt項目Data(19).mintHome > 1300 Then
-                    intMasterSub = gudt項目Data(19).mintHome Mod 100
+                If gudt項目Data(C_季節).mintHome > 1300 Then
+                    intMasterSub = gudt項目Data(C_季節).mintHome Mod 100
                 End If
             Case "txt季節To"
                 lblNM = lbl季節NmTo
                 intMaster = 13
                 dtb = gdtbKisetu
                 intMasterSub = 3
-                If gudt項目Data(19).mintHome > 1300 Then
-                    intMasterSub = gudt項目Data(19).mintHome Mod 100
+                If gudt項目Data(C_季節).mintHome > 1300 Then
+                    intMasterSub = gudt項目Data(C_季節).mintHome Mod 100
                 End If
         End Select
         ' Every case that sets intMaster above 0 also sets dtb and lblNM, so both can be used here
@@ -357,7 +357,7 @@ Partial Public Class H0509YS
         lbl年月から.Visible = False
         txt年月To.Visible = False
         cbo年月To.Visible = False
-        If gudt項目Data(2).mintNoteFlag = 0 Then
+        If gudt項目Data(C_年月).mintNoteFlag = 0 Then
             lbl年月NmFrom.Visible = False
             lbl年月NmTo.Visible = False
         End If
@@ -368,7 +368,7 @@ Partial Public Class H0509YS
         lbl日付から.Visible = False
         txt日付To.Visible = False
         cbo日付To.Visible = False
-        If gudt項目Data(3).mintNoteFlag = 0 Then
+        If gudt項目Data(C_日付).mintNoteFlag = 0 Then
             lbl日付NmFrom.Visible = True
             lbl日付NmTo.Visible = False
         End If
@@ -398,7 +398,7 @@ Partial Public Class H0509YS
         lbl年月から.Visible = True
         txt年月To.Visible = True
         cbo年月To.Visible = True
-        If gudt項目Data(2).mintNoteFlag = 0 Then
+        If gudt項目Data(C_年月).mintNoteFlag = 0 Then
             lbl年月NmFrom.Visible = True
             lbl年月NmTo.Visible = True
         End If
@@ -409,7 +409,7 @@ Partial Public Class H0509YS
         lbl日付から.Visible = True
         txt日付To.Visible = True
         cbo日付To.Visible = True
-        If gudt項目Data(3).mintNoteFlag = 0 Then
+        If gudt項目Data(C_日付).mintNoteFlag = 0 Then
             lbl日付NmFrom.Visible = True
             lbl日付NmTo.Visible = True
         End If
@@ -425,7 +425,7 @@ Partial Public Class H0509YS
         ' The start date is worked out first; the To month is then copied from From when the
         ' item's flag is 0, so the end date uses the copied month.
         subSYyyyMm_To_SDate()
-        If gudt項目Data(2).mintToTxtFlag = 0 Then
+        If gudt項目Data(C_年月).mintToTxtFlag = 0 Then
             CType(txt年月To, TextBox).Text = CType(txt年月From, TextBox).Text
         End If
         subEYyyyMm_To_EDate()

@@ -248,36 +248,35 @@ Partial Public Class H0509YS
         'テキストボックスの項目番号
         With Me
             ' From boxes always get odd numbers and To boxes get the even number that follows.
-            ' This matches the constants above and the item order in gudt項目Data. Tags 25, 26 and
-            ' 28 are written as literals but follow the same rule.
-            .txt店舗From.Tag = 1
-            .txt店舗To.Tag = 2
-            .txt年月From.Tag = 3
-            .txt年月To.Tag = 4
-            .txt日付From.Tag = 5
-            .txt日付To.Tag = 6
-            .txt大分類From.Tag = 7
-            .txt大分類To.Tag = 8
-            .txt分類From.Tag = 9
-            .txt分類To.Tag = 10
-            .txt部門From.Tag = 11
-            .txt部門To.Tag = 12
-            .txt仕入先From.Tag = 13
-            .txt仕入先To.Tag = 14
-            .txtメーカーFrom.Tag = 15
-            .txtメーカーTo.Tag = 16
-            .txt商品From.Tag = 17
-            .txt商品To.Tag = 18
-            .txt得意先From.Tag = 19
-            .txt得意先To.Tag = 20
+            ' This matches the item order in gudt項目Data.
+            .txt店舗From.Tag = C_店舗F
+            .txt店舗To.Tag = C_店舗T
+            .txt年月From.Tag = C_年月F
+            .txt年月To.Tag = C_年月T
+            .txt日付From.Tag = C_日付F
+            .txt日付To.Tag = C_日付T
+            .txt大分類From.Tag = C_大分F
+            .txt大分類To.Tag = C_大分T
+            .txt分類From.Tag = C_分類F
+            .txt分類To.Tag = C_分類T
+            .txt部門From.Tag = C_部門F
+            .txt部門To.Tag = C_部門T
+            .txt仕入先From.Tag = C_仕入先F
+            .txt仕入先To.Tag = C_仕入先T
+            .txtメーカーFrom.Tag = C_メーカーF
+            .txtメーカーTo.Tag = C_メーカーT
+            .txt商品From.Tag = C_商品F
+            .txt商品To.Tag = C_商品T
+            .txt得意先From.Tag = C_得意先F
+            .txt得意先To.Tag = C_得意先T
             .txt担当者From.Tag = C_担当者F
             .txt担当者To.Tag = C_担当者T
             .txtクラスFrom.Tag = C_クラスF
             .txtクラスTo.Tag = C_クラスT
-            .txt委託From.Tag = 25
-            .txt委託To.Tag = 26
+            .txt委託From.Tag = C_委託F
+            .txt委託To.Tag = C_委託T
             .txtレポートFrom.Tag = C_レポートF
-            .txtレポートTo.Tag = 28
+            .txtレポートTo.Tag = C_レポートT
             .txtレジFrom.Tag = C_レジF
             .txtレジTo.Tag = C_レジT
             .txt品番From.Tag = C_品番F
@@ -353,102 +352,102 @@ Partial Public Class H0509YS
         '店舗
         Dim strData_Tenpo() As String
         strData_Tenpo = Split(gudtMyIni.Xml店舗, ",")
-        sub各項目定義変換処理(strData_Tenpo, 1)
+        sub各項目定義変換処理(strData_Tenpo, C_店舗)
         ' ''**********************************************
         ''年月
         Dim strData_Nengetu() As String
         strData_Nengetu = Split(gudtMyIni.Xml年月, ",")
-        sub各項目定義変換処理(strData_Nengetu, 2)
+        sub各項目定義変換処理(strData_Nengetu, C_年月)
         ' ''**********************************************
         ''日付
         Dim strData_Hizuke() As String
         strData_Hizuke = Split(gudtMyIni.Xml日付, ",")
-        sub各項目定義変換処理(strData_Hizuke, 3)
+        sub各項目定義変換処理(strData_Hizuke, C_日付)
         ' ''**********************************************
         ''大分類
         Dim strData_Daibunrui() As String
         strData_Daibunrui = Split(gudtMyIni.Xml大分類, ",")
-        sub各項目定義変換処理(strData_Daibunrui, 4)
+        sub各項目定義変換処理(strData_Daibunrui, C_大分)
         ' ''**********************************************
         ''分類
         Dim strData_Bunrui() As String
         strData_Bunrui = Split(gudtMyIni.Xml分類, ",")
-        sub各項目定義変換処理(strData_Bunrui, 5)
+        sub各項目定義変換処理(strData_Bunrui, C_分類)
         ' ''**********************************************
         ''部門
         Dim strData_Bumon() As String
         strData_Bumon = Split(gudtMyIni.Xml部門, ",")
-        sub各項目定義変換処理(strData_Bumon, 6)
+        sub各項目定義変換処理(strData_Bumon, C_部門)
         ' ''**********************************************
         ''仕入先
         Dim strData_Siiresaki() As String
         strData_Siiresaki = Split(gudtMyIni.Xml仕入先, ",")
-        sub各項目定義変換処理(strData_Siiresaki, 7)
+        sub各項目定義変換処理(strData_Siiresaki, C_仕入先)
         ' ''**********************************************
         ''メーカー
         Dim strData_Maker() As String
         strData_Maker = Split(gudtMyIni.Xmlメーカー, ",")
-        sub各項目定義変換処理(strData_Maker, 8)
+        sub各項目定義変換処理(strData_Maker, C_メーカー)
         ' ''**********************************************
         ''商品
         Dim strData_Syouhin() As String
         strData_Syouhin = Split(gudtMyIni.Xml商品, ",")
-        sub各項目定義変換処理(strData_Syouhin, 9)
+        sub各項目定義変換処理(strData_Syouhin, C_商品)
         ' ''**********************************************
         ''得意先
         Dim strData_Tokuisaki() As String
         strData_Tokuisaki = Split(gudtMyIni.Xml得意先, ",")
-        sub各項目定義変換処理(strData_Tokuisaki, 10)
+        sub各項目定義変換処理(strData_Tokuisaki, C_得意先)
         ' ''**********************************************
         ''担当者
         Dim strData_Tantousya() As String
         strData_Tantousya = Split(gudtMyIni.Xml担当者, ",")
-        sub各項目定義変換処理(strData_Tantousya, 11)
+        sub各項目定義変換処理(strData_Tantousya, C_担当者)
         ' ''**********************************************
         ''クラス
         Dim strData_Class() As String
         strData_Class = Split(gudtMyIni.Xmlクラス, ",")
-        sub各項目定義変換処理(strData_Class, 12)
+        sub各項目定義変換処理(strData_Class, C_クラス)
         ' ''**********************************************
         ''委託
         Dim strData_Itaku() As String
         strData_Itaku = Split(gudtMyIni.Xml委託, ",")
-        sub各項目定義変換処理(strData_Itaku, 13)
+        sub各項目定義変換処理(strData_Itaku, C_委託)
         '**********************************************
         'レポート
         Dim strData_Report() As String
         strData_Report = Split(gudtMyIni.Xmlレポート, ",")
-        sub各項目定義変換処理(strData_Report, 14)
+        sub各項目定義変換処理(strData_Report, C_レポート)
         ' ''**********************************************
         ''レジ
         Dim strData_Regi() As String
         strData_Regi = Split(gudtMyIni.Xmlレジ, ",")
-        sub各項目定義変換処理(strData_Regi, 15)
+        sub各項目定義変換処理(strData_Regi, C_レジ)
         ' ''**********************************************
         ''品番
         Dim strData_SyouhinB() As String
         strData_SyouhinB = Split(gudtMyIni.Xml品番, ",")
-        sub各項目定義変換処理(strData_SyouhinB, 16)
+        sub各項目定義変換処理(strData_SyouhinB, C_品番)
         ' ''**********************************************
         ''カラー
         Dim strData_Color() As String
         strData_Color = Split(gudtMyIni.Xmlカラー, ",")
-        sub各項目定義変換処理(strData_Color, 17)
+        sub各項目定義変換処理(strData_Color, C_カラー)
         ' ''**********************************************
         ''サイズ
         Dim strData_Size() As String
         strData_Size = Split(gudtMyIni.Xmlサイズ, ",")
-        sub各項目定義変換処理(strData_Size, 18)
+        sub各項目定義変換処理(strData_Size, C_サイズ)
         ' ''**********************************************
         ''季節
         Dim strData_Kisetu() As String
         strData_Kisetu = Split(gudtMyIni.Xml季節, ",")
-        sub各項目定義変換処理(strData_Kisetu, 19)
+        sub各項目定義変換処理(strData_Kisetu, C_季節)
         ' ''**********************************************
         ''年月日
         Dim strData_Nenngappi2() As String
         strData_Nenngappi2 = Split(gudtMyIni.Xml年月日, ",")
-        sub各項目定義変換処理(strData_Nenngappi2, 20)
+        sub各項目定義変換処理(strData_Nenngappi2, C_年月日)
     End Sub
 
     ''' <summary>
@@ -482,7 +481,7 @@ Partial Public Class H0509YS
             ' Item 16 (品番) keeps its start and end values as text, and only the end value is
             ' trimmed. Every other item converts fields 10 and 11 with CLng, so those fields must
             ' be whole numbers within the Long range.
-            If intI = 16 Then '品番コードのみ文字データが入る
+            If intI = C_品番 Then '品番コードのみ文字データが入る
                 .mstrInitFrom = strData(10)
                 .mstrInitTo = strData(11).Trim
             Else
