@@ -27,22 +27,22 @@ Partial Public Class H0509YS
     ''' </summary>
     Public Sub sub画面項目セット処理()
 
-        ' flag is not a yes/no value. It holds the lowest TabIndex seen so far. Starting at 99
+        ' intFirstTabIndex holds the lowest TabIndex seen so far. Starting at 99
         ' means a box can only become mtxtBoxFirst if its TabIndex is 98 or less, which needs a
         ' mintIndex of 49 or less. If no shown box qualifies, mtxtBoxFirst keeps whatever it held
         ' before this call.
-        Dim flag As Integer
-        Dim minIndexMax As Integer
-        ' MinIndex is the table position being processed, and it alone selects the row's controls
+        Dim intFirstTabIndex As Integer
+        Dim intLastTabIndex As Integer
+        ' intItemNo is the table position being processed, and it alone selects the row's controls
         ' in the Select Case below.
-        Dim MinIndex As Integer
+        Dim intItemNo As Integer
 
         '初期値
-        flag = 99
-        ' Despite its name, minIndexMax holds the highest TabIndex seen so far, used for
+        intFirstTabIndex = 99
+        ' intLastTabIndex holds the highest TabIndex seen so far, used for
         ' mtxtBoxLast. Starting at 0 lets any counted box with TabIndex 1 or more win. If nothing
         ' is counted, mtxtBoxLast keeps its previous value.
-        minIndexMax = 0
+        intLastTabIndex = 0
 
 
         ' Trim turns Nothing into an empty string, so a null or blank memo on entry 0 keeps the
@@ -53,12 +53,12 @@ Partial Public Class H0509YS
 
         ' Starts at 1 because entry 0 is the title record. With a one-element table the loop body
         ' never runs, and neither focus field changes.
-        For MinIndex = 1 To gudt項目Data.Length - 1
-            With gudt項目Data(MinIndex)
+        For intItemNo = 1 To gudt項目Data.Length - 1
+            With gudt項目Data(intItemNo)
                 ' The table position alone decides which controls an entry drives, so reordering
                 ' gudt項目Data moves settings onto the wrong row. Tab order comes from mintIndex,
                 ' not from position.
-                Select Case MinIndex
+                Select Case intItemNo
                     Case C_店舗
                         ' A zero mintFlag leaves the row's controls as they already are. Nothing
                         ' in this method hides a control that was shown before.
@@ -174,30 +174,30 @@ Partial Public Class H0509YS
                                 cbo店舗From.Enabled = False
                                 lbl店舗NmTo.Visible = False
                             End If
-                            '関数が呼ばれる度にminIndexMaxに一番若いIndex入れる
+                            '関数が呼ばれる度にintFirstTabIndexに一番若いIndex入れる
                             'data_Sentaku_baseの変更によりTabindexが設定されるため処理店舗の場合は行う
-                            If .mintFlag = 1 AndAlso flag > Me.txt店舗From.TabIndex AndAlso gintIni処理店舗 = 99999 Then
+                            If .mintFlag = 1 AndAlso intFirstTabIndex > Me.txt店舗From.TabIndex AndAlso gintIni処理店舗 = 99999 Then
                                 ' Only reached while no store is fixed and mintFlag is 1, so a
                                 ' delegated store row with mintFlag 2 never becomes the first
                                 ' input.
                                 mtxtBoxFirst = Me.txt店舗From
-                                flag = Me.txt店舗From.TabIndex
+                                intFirstTabIndex = Me.txt店舗From.TabIndex
                             End If
                             ' The To box counts only while mintToTxtFlag is still 1. The reset
                             ' above clears it for every non-range store row.
-                            If .mintToTxtFlag = 1 AndAlso flag > Me.txt店舗To.TabIndex AndAlso gintIni処理店舗 = 99999 Then
+                            If .mintToTxtFlag = 1 AndAlso intFirstTabIndex > Me.txt店舗To.TabIndex AndAlso gintIni処理店舗 = 99999 Then
                                 mtxtBoxFirst = Me.txt店舗To
-                                flag = Me.txt店舗To.TabIndex
+                                intFirstTabIndex = Me.txt店舗To.TabIndex
                             End If
                             ' A larger TabIndex replaces the current last input. From is compared
                             ' before To, so for one row To wins, being one higher.
-                            If .mintFlag = 1 AndAlso minIndexMax < Me.txt店舗From.TabIndex AndAlso gintIni処理店舗 = 99999 Then
+                            If .mintFlag = 1 AndAlso intLastTabIndex < Me.txt店舗From.TabIndex AndAlso gintIni処理店舗 = 99999 Then
                                 mtxtBoxLast = Me.txt店舗From
-                                minIndexMax = Me.txt店舗From.TabIndex
+                                intLastTabIndex = Me.txt店舗From.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso minIndexMax < Me.txt店舗To.TabIndex AndAlso gintIni処理店舗 = 99999 Then
+                            If .mintToTxtFlag = 1 AndAlso intLastTabIndex < Me.txt店舗To.TabIndex AndAlso gintIni処理店舗 = 99999 Then
                                 mtxtBoxLast = Me.txt店舗To
-                                minIndexMax = Me.txt店舗To.TabIndex
+                                intLastTabIndex = Me.txt店舗To.TabIndex
                             End If
                         End If
                     ' The year-month row shows its picker whenever mintFlag is nonzero. A single
@@ -285,26 +285,26 @@ Partial Public Class H0509YS
                                 End If
                             End If
                         End If
-                        '関数が呼ばれる度にminIndexMaxに一番若いIndex入れる
+                        '関数が呼ばれる度にintFirstTabIndexに一番若いIndex入れる
                         'data_Sentaku_baseの変更によりTabindexが設定されるため処理店舗の場合は行う
-                        If .mintFlag = 1 AndAlso flag > txt年月From.TabIndex Then
+                        If .mintFlag = 1 AndAlso intFirstTabIndex > txt年月From.TabIndex Then
                             ' The first/last checks for this row run even when mintFlag is 0. Only
                             ' mintFlag 1 admits the From box, and only mintToTxtFlag 1 admits the
                             ' To box.
                             mtxtBoxFirst = txt年月From
-                            flag = txt年月From.TabIndex
+                            intFirstTabIndex = txt年月From.TabIndex
                         End If
-                        If .mintToTxtFlag = 1 AndAlso flag > txt年月To.TabIndex Then
+                        If .mintToTxtFlag = 1 AndAlso intFirstTabIndex > txt年月To.TabIndex Then
                             mtxtBoxFirst = txt年月To
-                            flag = txt年月To.TabIndex
+                            intFirstTabIndex = txt年月To.TabIndex
                         End If
-                        If .mintFlag = 1 AndAlso minIndexMax < txt年月From.TabIndex Then
+                        If .mintFlag = 1 AndAlso intLastTabIndex < txt年月From.TabIndex Then
                             mtxtBoxLast = txt年月From
-                            minIndexMax = txt年月From.TabIndex
+                            intLastTabIndex = txt年月From.TabIndex
                         End If
-                        If .mintToTxtFlag = 1 AndAlso minIndexMax < txt年月To.TabIndex Then
+                        If .mintToTxtFlag = 1 AndAlso intLastTabIndex < txt年月To.TabIndex Then
                             mtxtBoxLast = txt年月To
-                            minIndexMax = txt年月To.TabIndex
+                            intLastTabIndex = txt年月To.TabIndex
                         End If
 
                     ' The date row takes its defaults from the table in both range and single
@@ -380,23 +380,23 @@ Partial Public Class H0509YS
                                 End If
                             End If
                         End If
-                        '関数が呼ばれる度にminIndexMaxに一番若いIndex入れる
+                        '関数が呼ばれる度にintFirstTabIndexに一番若いIndex入れる
                         'data_Sentaku_baseの変更によりTabindexが設定されるため処理店舗の場合は行う
-                        If .mintFlag = 1 AndAlso flag > txt日付From.TabIndex Then
+                        If .mintFlag = 1 AndAlso intFirstTabIndex > txt日付From.TabIndex Then
                             mtxtBoxFirst = txt日付From
-                            flag = txt日付From.TabIndex
+                            intFirstTabIndex = txt日付From.TabIndex
                         End If
-                        If .mintToTxtFlag = 1 AndAlso flag > txt日付To.TabIndex Then
+                        If .mintToTxtFlag = 1 AndAlso intFirstTabIndex > txt日付To.TabIndex Then
                             mtxtBoxFirst = txt日付To
-                            flag = txt日付To.TabIndex
+                            intFirstTabIndex = txt日付To.TabIndex
                         End If
-                        If .mintFlag = 1 AndAlso minIndexMax < txt日付From.TabIndex Then
+                        If .mintFlag = 1 AndAlso intLastTabIndex < txt日付From.TabIndex Then
                             mtxtBoxLast = txt日付From
-                            minIndexMax = txt日付From.TabIndex
+                            intLastTabIndex = txt日付From.TabIndex
                         End If
-                        If .mintToTxtFlag = 1 AndAlso minIndexMax < txt日付To.TabIndex Then
+                        If .mintToTxtFlag = 1 AndAlso intLastTabIndex < txt日付To.TabIndex Then
                             mtxtBoxLast = txt日付To
-                            minIndexMax = txt日付To.TabIndex
+                            intLastTabIndex = txt日付To.TabIndex
                         End If
 
                     ' Rows 4 and 5 always show From, its picker and, for a range, the To side
@@ -469,23 +469,23 @@ Partial Public Class H0509YS
                                 End If
                             End If
                         End If
-                        '関数が呼ばれる度にminIndexMaxに一番若いIndex入れる
+                        '関数が呼ばれる度にintFirstTabIndexに一番若いIndex入れる
                         'data_Sentaku_baseの変更によりTabindexが設定されるため処理店舗の場合は行う
-                        If .mintFlag = 1 AndAlso flag > Me.txt大分類From.TabIndex Then
+                        If .mintFlag = 1 AndAlso intFirstTabIndex > Me.txt大分類From.TabIndex Then
                             mtxtBoxFirst = Me.txt大分類From
-                            flag = Me.txt大分類From.TabIndex
+                            intFirstTabIndex = Me.txt大分類From.TabIndex
                         End If
-                        If .mintToTxtFlag = 1 AndAlso flag > Me.txt大分類To.TabIndex Then
+                        If .mintToTxtFlag = 1 AndAlso intFirstTabIndex > Me.txt大分類To.TabIndex Then
                             mtxtBoxFirst = Me.txt大分類To
-                            flag = Me.txt大分類To.TabIndex
+                            intFirstTabIndex = Me.txt大分類To.TabIndex
                         End If
-                        If .mintFlag = 1 AndAlso minIndexMax < Me.txt大分類From.TabIndex Then
+                        If .mintFlag = 1 AndAlso intLastTabIndex < Me.txt大分類From.TabIndex Then
                             mtxtBoxLast = Me.txt大分類From
-                            minIndexMax = Me.txt大分類From.TabIndex
+                            intLastTabIndex = Me.txt大分類From.TabIndex
                         End If
-                        If .mintToTxtFlag = 1 AndAlso minIndexMax < Me.txt大分類To.TabIndex Then
+                        If .mintToTxtFlag = 1 AndAlso intLastTabIndex < Me.txt大分類To.TabIndex Then
                             mtxtBoxLast = Me.txt大分類To
-                            minIndexMax = Me.txt大分類To.TabIndex
+                            intLastTabIndex = Me.txt大分類To.TabIndex
                         End If
 
                     ' Same layout and defaults as row 4. Only the controls and the default digits
@@ -553,23 +553,23 @@ Partial Public Class H0509YS
                                 End If
                             End If
                         End If
-                        '関数が呼ばれる度にminIndexMaxに一番若いIndex入れる
+                        '関数が呼ばれる度にintFirstTabIndexに一番若いIndex入れる
                         'data_Sentaku_baseの変更によりTabindexが設定されるため処理店舗の場合は行う
-                        If .mintFlag = 1 AndAlso flag > Me.txt分類From.TabIndex Then
+                        If .mintFlag = 1 AndAlso intFirstTabIndex > Me.txt分類From.TabIndex Then
                             mtxtBoxFirst = Me.txt分類From
-                            flag = Me.txt分類From.TabIndex
+                            intFirstTabIndex = Me.txt分類From.TabIndex
                         End If
-                        If .mintToTxtFlag = 1 AndAlso flag > Me.txt分類To.TabIndex Then
+                        If .mintToTxtFlag = 1 AndAlso intFirstTabIndex > Me.txt分類To.TabIndex Then
                             mtxtBoxFirst = Me.txt分類To
-                            flag = Me.txt分類To.TabIndex
+                            intFirstTabIndex = Me.txt分類To.TabIndex
                         End If
-                        If .mintFlag = 1 AndAlso minIndexMax < Me.txt分類From.TabIndex Then
+                        If .mintFlag = 1 AndAlso intLastTabIndex < Me.txt分類From.TabIndex Then
                             mtxtBoxLast = Me.txt分類From
-                            minIndexMax = Me.txt分類From.TabIndex
+                            intLastTabIndex = Me.txt分類From.TabIndex
                         End If
-                        If .mintToTxtFlag = 1 AndAlso minIndexMax < Me.txt分類To.TabIndex Then
+                        If .mintToTxtFlag = 1 AndAlso intLastTabIndex < Me.txt分類To.TabIndex Then
                             mtxtBoxLast = Me.txt分類To
-                            minIndexMax = Me.txt分類To.TabIndex
+                            intLastTabIndex = Me.txt分類To.TabIndex
                         End If
 
                     ' Rows 6, 7, 8 and 19 treat mintFlag 1 and other nonzero values differently.
@@ -657,23 +657,23 @@ Partial Public Class H0509YS
                                 .mintToTxtFlag = 0
                                 Call Sub画面項目セット部門_Sub()
                             End If
-                            '関数が呼ばれる度にminIndexMaxに一番若いIndex入れる
+                            '関数が呼ばれる度にintFirstTabIndexに一番若いIndex入れる
                             'data_Sentaku_baseの変更によりTabindexが設定されるため処理店舗の場合は行う
-                            If .mintFlag = 1 AndAlso flag > Me.txt部門From.TabIndex Then
+                            If .mintFlag = 1 AndAlso intFirstTabIndex > Me.txt部門From.TabIndex Then
                                 mtxtBoxFirst = Me.txt部門From
-                                flag = Me.txt部門From.TabIndex
+                                intFirstTabIndex = Me.txt部門From.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso flag > Me.txt部門To.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intFirstTabIndex > Me.txt部門To.TabIndex Then
                                 mtxtBoxFirst = Me.txt部門To
-                                flag = Me.txt部門To.TabIndex
+                                intFirstTabIndex = Me.txt部門To.TabIndex
                             End If
-                            If .mintFlag = 1 AndAlso minIndexMax < Me.txt部門From.TabIndex Then
+                            If .mintFlag = 1 AndAlso intLastTabIndex < Me.txt部門From.TabIndex Then
                                 mtxtBoxLast = Me.txt部門From
-                                minIndexMax = Me.txt部門From.TabIndex
+                                intLastTabIndex = Me.txt部門From.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso minIndexMax < Me.txt部門To.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intLastTabIndex < Me.txt部門To.TabIndex Then
                                 mtxtBoxLast = Me.txt部門To
-                                minIndexMax = Me.txt部門To.TabIndex
+                                intLastTabIndex = Me.txt部門To.TabIndex
                             End If
                         End If
 
@@ -748,23 +748,23 @@ Partial Public Class H0509YS
                                 ' with mintToTxtFlag 0.
                                 Call Sub画面項目セット仕入先_Sub()
                             End If
-                            '関数が呼ばれる度にminIndexMaxに一番若いIndex入れる
+                            '関数が呼ばれる度にintFirstTabIndexに一番若いIndex入れる
                             'data_Sentaku_baseの変更によりTabindexが設定されるため処理店舗の場合は行う
-                            If .mintFlag = 1 AndAlso flag > Me.txt仕入先From.TabIndex Then
+                            If .mintFlag = 1 AndAlso intFirstTabIndex > Me.txt仕入先From.TabIndex Then
                                 mtxtBoxFirst = Me.txt仕入先From
-                                flag = Me.txt仕入先From.TabIndex
+                                intFirstTabIndex = Me.txt仕入先From.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso flag > Me.txt仕入先To.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intFirstTabIndex > Me.txt仕入先To.TabIndex Then
                                 mtxtBoxFirst = Me.txt仕入先To
-                                flag = Me.txt仕入先To.TabIndex
+                                intFirstTabIndex = Me.txt仕入先To.TabIndex
                             End If
-                            If .mintFlag = 1 AndAlso minIndexMax < Me.txt仕入先From.TabIndex Then
+                            If .mintFlag = 1 AndAlso intLastTabIndex < Me.txt仕入先From.TabIndex Then
                                 mtxtBoxLast = Me.txt仕入先From
-                                minIndexMax = Me.txt仕入先From.TabIndex
+                                intLastTabIndex = Me.txt仕入先From.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso minIndexMax < Me.txt仕入先To.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intLastTabIndex < Me.txt仕入先To.TabIndex Then
                                 mtxtBoxLast = Me.txt仕入先To
-                                minIndexMax = Me.txt仕入先To.TabIndex
+                                intLastTabIndex = Me.txt仕入先To.TabIndex
                             End If
                         End If
 
@@ -839,25 +839,25 @@ Partial Public Class H0509YS
                                 ' with mintToTxtFlag 0.
                                 Call Sub画面項目セットメーカー_Sub()
                             End If
-                            '関数が呼ばれる度にminIndexMaxに一番若いIndex入れる
+                            '関数が呼ばれる度にintFirstTabIndexに一番若いIndex入れる
                             'data_Sentaku_baseの変更によりTabindexが設定されるため処理店舗の場合は行う
-                            If .mintFlag = 1 AndAlso flag > Me.txtメーカーFrom.TabIndex Then
+                            If .mintFlag = 1 AndAlso intFirstTabIndex > Me.txtメーカーFrom.TabIndex Then
                                 ' Only mintFlag 1 lets the maker From box become the first input.
                                 ' A delegated maker row is left out.
                                 mtxtBoxFirst = Me.txtメーカーFrom
-                                flag = Me.txtメーカーFrom.TabIndex
+                                intFirstTabIndex = Me.txtメーカーFrom.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso flag > Me.txtメーカーTo.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intFirstTabIndex > Me.txtメーカーTo.TabIndex Then
                                 mtxtBoxFirst = Me.txtメーカーTo
-                                flag = Me.txtメーカーTo.TabIndex
+                                intFirstTabIndex = Me.txtメーカーTo.TabIndex
                             End If
-                            If .mintFlag = 1 AndAlso minIndexMax < Me.txtメーカーFrom.TabIndex Then
+                            If .mintFlag = 1 AndAlso intLastTabIndex < Me.txtメーカーFrom.TabIndex Then
                                 mtxtBoxLast = Me.txtメーカーFrom
-                                minIndexMax = Me.txtメーカーFrom.TabIndex
+                                intLastTabIndex = Me.txtメーカーFrom.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso minIndexMax < Me.txtメーカーTo.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intLastTabIndex < Me.txtメーカーTo.TabIndex Then
                                 mtxtBoxLast = Me.txtメーカーTo
-                                minIndexMax = Me.txtメーカーTo.TabIndex
+                                intLastTabIndex = Me.txtメーカーTo.TabIndex
                             End If
                         End If
 
@@ -929,25 +929,25 @@ Partial Public Class H0509YS
                                 End If
                             End If
                         End If
-                        '関数が呼ばれる度にminIndexMaxに一番若いIndex入れる
+                        '関数が呼ばれる度にintFirstTabIndexに一番若いIndex入れる
                         'data_Sentaku_baseの変更によりTabindexが設定されるため処理店舗の場合は行う
-                        If .mintFlag = 1 AndAlso flag > Me.txt商品From.TabIndex Then
+                        If .mintFlag = 1 AndAlso intFirstTabIndex > Me.txt商品From.TabIndex Then
                             ' The first/last checks for this row run even when mintFlag is 0. A
                             ' hidden item row can count only through mintToTxtFlag 1.
                             mtxtBoxFirst = Me.txt商品From
-                            flag = Me.txt商品From.TabIndex
+                            intFirstTabIndex = Me.txt商品From.TabIndex
                         End If
-                        If .mintToTxtFlag = 1 AndAlso flag > Me.txt商品To.TabIndex Then
+                        If .mintToTxtFlag = 1 AndAlso intFirstTabIndex > Me.txt商品To.TabIndex Then
                             mtxtBoxFirst = Me.txt商品To
-                            flag = Me.txt商品To.TabIndex
+                            intFirstTabIndex = Me.txt商品To.TabIndex
                         End If
-                        If .mintFlag = 1 AndAlso minIndexMax < Me.txt商品From.TabIndex Then
+                        If .mintFlag = 1 AndAlso intLastTabIndex < Me.txt商品From.TabIndex Then
                             mtxtBoxLast = Me.txt商品From
-                            minIndexMax = Me.txt商品From.TabIndex
+                            intLastTabIndex = Me.txt商品From.TabIndex
                         End If
-                        If .mintToTxtFlag = 1 AndAlso minIndexMax < Me.txt商品To.TabIndex Then
+                        If .mintToTxtFlag = 1 AndAlso intLastTabIndex < Me.txt商品To.TabIndex Then
                             mtxtBoxLast = Me.txt商品To
-                            minIndexMax = Me.txt商品To.TabIndex
+                            intLastTabIndex = Me.txt商品To.TabIndex
                         End If
 
                     ' Row 10 follows the same layout as the item row, and its default text uses
@@ -1016,25 +1016,25 @@ Partial Public Class H0509YS
                                 End If
                             End If
 
-                            '関数が呼ばれる度にminIndexMaxに一番若いIndex入れる
+                            '関数が呼ばれる度にintFirstTabIndexに一番若いIndex入れる
                             'data_Sentaku_baseの変更によりTabindexが設定されるため処理店舗の場合は行う
-                            If .mintFlag = 1 AndAlso flag > Me.txt得意先From.TabIndex Then
+                            If .mintFlag = 1 AndAlso intFirstTabIndex > Me.txt得意先From.TabIndex Then
                                 ' These checks run inside the mintFlag test, so a hidden customer
                                 ' row is never chosen as the first or last input.
                                 mtxtBoxFirst = Me.txt得意先From
-                                flag = Me.txt得意先From.TabIndex
+                                intFirstTabIndex = Me.txt得意先From.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso flag > Me.txt得意先To.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intFirstTabIndex > Me.txt得意先To.TabIndex Then
                                 mtxtBoxFirst = Me.txt得意先To
-                                flag = Me.txt得意先To.TabIndex
+                                intFirstTabIndex = Me.txt得意先To.TabIndex
                             End If
-                            If .mintFlag = 1 AndAlso minIndexMax < Me.txt得意先From.TabIndex Then
+                            If .mintFlag = 1 AndAlso intLastTabIndex < Me.txt得意先From.TabIndex Then
                                 mtxtBoxLast = Me.txt得意先From
-                                minIndexMax = Me.txt得意先From.TabIndex
+                                intLastTabIndex = Me.txt得意先From.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso minIndexMax < Me.txt得意先To.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intLastTabIndex < Me.txt得意先To.TabIndex Then
                                 mtxtBoxLast = Me.txt得意先To
-                                minIndexMax = Me.txt得意先To.TabIndex
+                                intLastTabIndex = Me.txt得意先To.TabIndex
                             End If
                         End If
 
@@ -1104,23 +1104,23 @@ Partial Public Class H0509YS
                                 End If
                             End If
 
-                            '関数が呼ばれる度にminIndexMaxに一番若いIndex入れる
+                            '関数が呼ばれる度にintFirstTabIndexに一番若いIndex入れる
                             'data_Sentaku_baseの変更によりTabindexが設定されるため処理店舗の場合は行う
-                            If .mintFlag = 1 AndAlso flag > Me.txt担当者From.TabIndex Then
+                            If .mintFlag = 1 AndAlso intFirstTabIndex > Me.txt担当者From.TabIndex Then
                                 mtxtBoxFirst = Me.txt担当者From
-                                flag = Me.txt担当者From.TabIndex
+                                intFirstTabIndex = Me.txt担当者From.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso flag > Me.txt担当者To.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intFirstTabIndex > Me.txt担当者To.TabIndex Then
                                 mtxtBoxFirst = Me.txt担当者To
-                                flag = Me.txt担当者To.TabIndex
+                                intFirstTabIndex = Me.txt担当者To.TabIndex
                             End If
-                            If .mintFlag = 1 AndAlso minIndexMax < Me.txt担当者From.TabIndex Then
+                            If .mintFlag = 1 AndAlso intLastTabIndex < Me.txt担当者From.TabIndex Then
                                 mtxtBoxLast = Me.txt担当者From
-                                minIndexMax = Me.txt担当者From.TabIndex
+                                intLastTabIndex = Me.txt担当者From.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso minIndexMax < Me.txt担当者To.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intLastTabIndex < Me.txt担当者To.TabIndex Then
                                 mtxtBoxLast = Me.txt担当者To
-                                minIndexMax = Me.txt担当者To.TabIndex
+                                intLastTabIndex = Me.txt担当者To.TabIndex
                             End If
                         End If
 
@@ -1188,23 +1188,23 @@ Partial Public Class H0509YS
                                 End If
                             End If
 
-                            '関数が呼ばれる度にminIndexMaxに一番若いIndex入れる
+                            '関数が呼ばれる度にintFirstTabIndexに一番若いIndex入れる
                             'data_Sentaku_baseの変更によりTabindexが設定されるため処理店舗の場合は行う
-                            If .mintFlag = 1 AndAlso flag > Me.txtクラスFrom.TabIndex Then
+                            If .mintFlag = 1 AndAlso intFirstTabIndex > Me.txtクラスFrom.TabIndex Then
                                 mtxtBoxFirst = Me.txtクラスFrom
-                                flag = Me.txtクラスFrom.TabIndex
+                                intFirstTabIndex = Me.txtクラスFrom.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso flag > Me.txtクラスTo.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intFirstTabIndex > Me.txtクラスTo.TabIndex Then
                                 mtxtBoxFirst = Me.txtクラスTo
-                                flag = Me.txtクラスTo.TabIndex
+                                intFirstTabIndex = Me.txtクラスTo.TabIndex
                             End If
-                            If .mintFlag = 1 AndAlso minIndexMax < Me.txtクラスFrom.TabIndex Then
+                            If .mintFlag = 1 AndAlso intLastTabIndex < Me.txtクラスFrom.TabIndex Then
                                 mtxtBoxLast = Me.txtクラスFrom
-                                minIndexMax = Me.txtクラスFrom.TabIndex
+                                intLastTabIndex = Me.txtクラスFrom.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso minIndexMax < Me.txtクラスTo.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intLastTabIndex < Me.txtクラスTo.TabIndex Then
                                 mtxtBoxLast = Me.txtクラスTo
-                                minIndexMax = Me.txtクラスTo.TabIndex
+                                intLastTabIndex = Me.txtクラスTo.TabIndex
                             End If
                         End If
 
@@ -1260,23 +1260,23 @@ Partial Public Class H0509YS
                                 lbl委託Note.Text = .mstrNoteContents
                             End If
 
-                            '関数が呼ばれる度にminIndexMaxに一番若いIndex入れる
+                            '関数が呼ばれる度にintFirstTabIndexに一番若いIndex入れる
                             'data_Sentaku_baseの変更によりTabindexが設定されるため処理店舗の場合は行う
-                            If .mintFlag = 1 AndAlso flag > Me.txt委託From.TabIndex Then
+                            If .mintFlag = 1 AndAlso intFirstTabIndex > Me.txt委託From.TabIndex Then
                                 mtxtBoxFirst = Me.txt委託From
-                                flag = Me.txt委託From.TabIndex
+                                intFirstTabIndex = Me.txt委託From.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso flag > Me.txt委託To.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intFirstTabIndex > Me.txt委託To.TabIndex Then
                                 mtxtBoxFirst = Me.txt委託To
-                                flag = Me.txt委託To.TabIndex
+                                intFirstTabIndex = Me.txt委託To.TabIndex
                             End If
-                            If .mintFlag = 1 AndAlso minIndexMax < Me.txt委託From.TabIndex Then
+                            If .mintFlag = 1 AndAlso intLastTabIndex < Me.txt委託From.TabIndex Then
                                 mtxtBoxLast = Me.txt委託From
-                                minIndexMax = Me.txt委託From.TabIndex
+                                intLastTabIndex = Me.txt委託From.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso minIndexMax < Me.txt委託To.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intLastTabIndex < Me.txt委託To.TabIndex Then
                                 mtxtBoxLast = Me.txt委託To
-                                minIndexMax = Me.txt委託To.TabIndex
+                                intLastTabIndex = Me.txt委託To.TabIndex
                             End If
                         End If
 
@@ -1328,23 +1328,23 @@ Partial Public Class H0509YS
                                 lblレポートNote.Text = .mstrNoteContents
                             End If
 
-                            '関数が呼ばれる度にminIndexMaxに一番若いIndex入れる
+                            '関数が呼ばれる度にintFirstTabIndexに一番若いIndex入れる
                             'data_Sentaku_baseの変更によりTabindexが設定されるため処理店舗の場合は行う
-                            If .mintFlag = 1 AndAlso flag > Me.txtレポートFrom.TabIndex Then
+                            If .mintFlag = 1 AndAlso intFirstTabIndex > Me.txtレポートFrom.TabIndex Then
                                 mtxtBoxFirst = Me.txtレポートFrom
-                                flag = Me.txtレポートFrom.TabIndex
+                                intFirstTabIndex = Me.txtレポートFrom.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso flag > Me.txtレポートTo.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intFirstTabIndex > Me.txtレポートTo.TabIndex Then
                                 mtxtBoxFirst = Me.txtレポートTo
-                                flag = Me.txtレポートTo.TabIndex
+                                intFirstTabIndex = Me.txtレポートTo.TabIndex
                             End If
-                            If .mintFlag = 1 AndAlso minIndexMax < Me.txtレポートFrom.TabIndex Then
+                            If .mintFlag = 1 AndAlso intLastTabIndex < Me.txtレポートFrom.TabIndex Then
                                 mtxtBoxLast = Me.txtレポートFrom
-                                minIndexMax = Me.txtレポートFrom.TabIndex
+                                intLastTabIndex = Me.txtレポートFrom.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso minIndexMax < Me.txtレポートTo.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intLastTabIndex < Me.txtレポートTo.TabIndex Then
                                 mtxtBoxLast = Me.txtレポートTo
-                                minIndexMax = Me.txtレポートTo.TabIndex
+                                intLastTabIndex = Me.txtレポートTo.TabIndex
                             End If
                         End If
 
@@ -1407,23 +1407,23 @@ Partial Public Class H0509YS
                                 End If
                             End If
 
-                            '関数が呼ばれる度にminIndexMaxに一番若いIndex入れる
+                            '関数が呼ばれる度にintFirstTabIndexに一番若いIndex入れる
                             'data_Sentaku_baseの変更によりTabindexが設定されるため処理店舗の場合は行う
-                            If .mintFlag = 1 AndAlso flag > Me.txtレジFrom.TabIndex Then
+                            If .mintFlag = 1 AndAlso intFirstTabIndex > Me.txtレジFrom.TabIndex Then
                                 mtxtBoxFirst = Me.txtレジFrom
-                                flag = Me.txtレジFrom.TabIndex
+                                intFirstTabIndex = Me.txtレジFrom.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso flag > Me.txtレジTo.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intFirstTabIndex > Me.txtレジTo.TabIndex Then
                                 mtxtBoxFirst = Me.txtレジTo
-                                flag = Me.txtレジTo.TabIndex
+                                intFirstTabIndex = Me.txtレジTo.TabIndex
                             End If
-                            If .mintFlag = 1 AndAlso minIndexMax < Me.txtレジFrom.TabIndex Then
+                            If .mintFlag = 1 AndAlso intLastTabIndex < Me.txtレジFrom.TabIndex Then
                                 mtxtBoxLast = Me.txtレジFrom
-                                minIndexMax = Me.txtレジFrom.TabIndex
+                                intLastTabIndex = Me.txtレジFrom.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso minIndexMax < Me.txtレジTo.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intLastTabIndex < Me.txtレジTo.TabIndex Then
                                 mtxtBoxLast = Me.txtレジTo
-                                minIndexMax = Me.txtレジTo.TabIndex
+                                intLastTabIndex = Me.txtレジTo.TabIndex
                             End If
                         End If
 
@@ -1497,23 +1497,23 @@ Partial Public Class H0509YS
                                 End If
                             End If
 
-                            '関数が呼ばれる度にminIndexMaxに一番若いIndex入れる
+                            '関数が呼ばれる度にintFirstTabIndexに一番若いIndex入れる
                             'data_Sentaku_baseの変更によりTabindexが設定されるため処理店舗の場合は行う
-                            If .mintFlag = 1 AndAlso flag > Me.txt品番From.TabIndex Then
+                            If .mintFlag = 1 AndAlso intFirstTabIndex > Me.txt品番From.TabIndex Then
                                 mtxtBoxFirst = Me.txt品番From
-                                flag = Me.txt品番From.TabIndex
+                                intFirstTabIndex = Me.txt品番From.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso flag > Me.txt品番to.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intFirstTabIndex > Me.txt品番to.TabIndex Then
                                 mtxtBoxFirst = Me.txt品番to
-                                flag = Me.txt品番to.TabIndex
+                                intFirstTabIndex = Me.txt品番to.TabIndex
                             End If
-                            If .mintFlag = 1 AndAlso minIndexMax < Me.txt品番From.TabIndex Then
+                            If .mintFlag = 1 AndAlso intLastTabIndex < Me.txt品番From.TabIndex Then
                                 mtxtBoxLast = Me.txt品番From
-                                minIndexMax = Me.txt品番From.TabIndex
+                                intLastTabIndex = Me.txt品番From.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso minIndexMax < Me.txt品番to.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intLastTabIndex < Me.txt品番to.TabIndex Then
                                 mtxtBoxLast = Me.txt品番to
-                                minIndexMax = Me.txt品番to.TabIndex
+                                intLastTabIndex = Me.txt品番to.TabIndex
                             End If
                         End If
 
@@ -1582,23 +1582,23 @@ Partial Public Class H0509YS
                                 End If
                             End If
 
-                            '関数が呼ばれる度にminIndexMaxに一番若いIndex入れる
+                            '関数が呼ばれる度にintFirstTabIndexに一番若いIndex入れる
                             'data_Sentaku_baseの変更によりTabindexが設定されるため処理店舗の場合は行う
-                            If .mintFlag = 1 AndAlso flag > Me.txtカラーFrom.TabIndex Then
+                            If .mintFlag = 1 AndAlso intFirstTabIndex > Me.txtカラーFrom.TabIndex Then
                                 mtxtBoxFirst = Me.txtカラーFrom
-                                flag = Me.txtカラーFrom.TabIndex
+                                intFirstTabIndex = Me.txtカラーFrom.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso flag > Me.txtカラーTo.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intFirstTabIndex > Me.txtカラーTo.TabIndex Then
                                 mtxtBoxFirst = Me.txtカラーTo
-                                flag = Me.txtカラーTo.TabIndex
+                                intFirstTabIndex = Me.txtカラーTo.TabIndex
                             End If
-                            If .mintFlag = 1 AndAlso minIndexMax < Me.txtカラーFrom.TabIndex Then
+                            If .mintFlag = 1 AndAlso intLastTabIndex < Me.txtカラーFrom.TabIndex Then
                                 mtxtBoxLast = Me.txtカラーFrom
-                                minIndexMax = Me.txtカラーFrom.TabIndex
+                                intLastTabIndex = Me.txtカラーFrom.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso minIndexMax < Me.txtカラーTo.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intLastTabIndex < Me.txtカラーTo.TabIndex Then
                                 mtxtBoxLast = Me.txtカラーTo
-                                minIndexMax = Me.txtカラーTo.TabIndex
+                                intLastTabIndex = Me.txtカラーTo.TabIndex
                             End If
                         End If
 
@@ -1665,23 +1665,23 @@ Partial Public Class H0509YS
                                 End If
                             End If
 
-                            '関数が呼ばれる度にminIndexMaxに一番若いIndex入れる
+                            '関数が呼ばれる度にintFirstTabIndexに一番若いIndex入れる
                             'data_Sentaku_baseの変更によりTabindexが設定されるため処理店舗の場合は行う
-                            If .mintFlag = 1 AndAlso flag > Me.txtサイズFrom.TabIndex Then
+                            If .mintFlag = 1 AndAlso intFirstTabIndex > Me.txtサイズFrom.TabIndex Then
                                 mtxtBoxFirst = Me.txtサイズFrom
-                                flag = Me.txtサイズFrom.TabIndex
+                                intFirstTabIndex = Me.txtサイズFrom.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso flag > Me.txtサイズTo.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intFirstTabIndex > Me.txtサイズTo.TabIndex Then
                                 mtxtBoxFirst = Me.txtサイズTo
-                                flag = Me.txtサイズTo.TabIndex
+                                intFirstTabIndex = Me.txtサイズTo.TabIndex
                             End If
-                            If .mintFlag = 1 AndAlso minIndexMax < Me.txtサイズFrom.TabIndex Then
+                            If .mintFlag = 1 AndAlso intLastTabIndex < Me.txtサイズFrom.TabIndex Then
                                 mtxtBoxLast = Me.txtサイズFrom
-                                minIndexMax = Me.txtサイズFrom.TabIndex
+                                intLastTabIndex = Me.txtサイズFrom.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso minIndexMax < Me.txtサイズTo.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intLastTabIndex < Me.txtサイズTo.TabIndex Then
                                 mtxtBoxLast = Me.txtサイズTo
-                                minIndexMax = Me.txtサイズTo.TabIndex
+                                intLastTabIndex = Me.txtサイズTo.TabIndex
                             End If
                         End If
 
@@ -1757,23 +1757,23 @@ Partial Public Class H0509YS
                                 ' with mintToTxtFlag 0.
                                 Call Sub画面項目セット季節_Sub()
                             End If
-                            '関数が呼ばれる度にminIndexMaxに一番若いIndex入れる
+                            '関数が呼ばれる度にintFirstTabIndexに一番若いIndex入れる
                             'data_Sentaku_baseの変更によりTabindexが設定されるため処理店舗の場合は行う
-                            If .mintFlag = 1 AndAlso flag > Me.txt季節From.TabIndex Then
+                            If .mintFlag = 1 AndAlso intFirstTabIndex > Me.txt季節From.TabIndex Then
                                 mtxtBoxFirst = Me.txt季節From
-                                flag = Me.txt季節From.TabIndex
+                                intFirstTabIndex = Me.txt季節From.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso flag > Me.txt季節To.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intFirstTabIndex > Me.txt季節To.TabIndex Then
                                 mtxtBoxFirst = Me.txt季節To
-                                flag = Me.txt季節To.TabIndex
+                                intFirstTabIndex = Me.txt季節To.TabIndex
                             End If
-                            If .mintFlag = 1 AndAlso minIndexMax < Me.txt季節From.TabIndex Then
+                            If .mintFlag = 1 AndAlso intLastTabIndex < Me.txt季節From.TabIndex Then
                                 mtxtBoxLast = Me.txt季節From
-                                minIndexMax = Me.txt季節From.TabIndex
+                                intLastTabIndex = Me.txt季節From.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso minIndexMax < Me.txt季節To.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intLastTabIndex < Me.txt季節To.TabIndex Then
                                 mtxtBoxLast = Me.txt季節To
-                                minIndexMax = Me.txt季節To.TabIndex
+                                intLastTabIndex = Me.txt季節To.TabIndex
                             End If
                         End If
 
@@ -1850,25 +1850,25 @@ Partial Public Class H0509YS
                                     lbl年月日NmTo.Visible = True
                                 End If
                             End If
-                            '関数が呼ばれる度にminIndexMaxに一番若いIndex入れる
+                            '関数が呼ばれる度にintFirstTabIndexに一番若いIndex入れる
                             'data_Sentaku_baseの変更によりTabindexが設定されるため処理店舗の場合は行う
-                            If .mintFlag = 1 AndAlso flag > txt年月日From.TabIndex Then
+                            If .mintFlag = 1 AndAlso intFirstTabIndex > txt年月日From.TabIndex Then
                                 ' These checks are inside the mintFlag test, so a hidden date row
                                 ' is never chosen as the first or last input.
                                 mtxtBoxFirst = txt年月日From
-                                flag = txt年月日From.TabIndex
+                                intFirstTabIndex = txt年月日From.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso flag > txt年月日To.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intFirstTabIndex > txt年月日To.TabIndex Then
                                 mtxtBoxFirst = txt年月日To
-                                flag = txt年月日To.TabIndex
+                                intFirstTabIndex = txt年月日To.TabIndex
                             End If
-                            If .mintFlag = 1 AndAlso minIndexMax < txt年月日From.TabIndex Then
+                            If .mintFlag = 1 AndAlso intLastTabIndex < txt年月日From.TabIndex Then
                                 mtxtBoxLast = txt年月日From
-                                minIndexMax = txt年月日From.TabIndex
+                                intLastTabIndex = txt年月日From.TabIndex
                             End If
-                            If .mintToTxtFlag = 1 AndAlso minIndexMax < txt年月日To.TabIndex Then
+                            If .mintToTxtFlag = 1 AndAlso intLastTabIndex < txt年月日To.TabIndex Then
                                 mtxtBoxLast = txt年月日To
-                                minIndexMax = txt年月日To.TabIndex
+                                intLastTabIndex = txt年月日To.TabIndex
                             End If
                         End If
                 End Select
