@@ -42,14 +42,14 @@ Partial Public Class H0509YS
     End Sub
 
     Private Sub frmTemplate_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim strMsgTitle As String
+        Dim strXmlFile As String
         Dim strMsgText As String
 
-        strMsgTitle = System.Windows.Forms.Application.StartupPath & "\INI\H0509YS_売上伝票印刷.xml"
-        strMsgText = "設定ファイル " & strMsgTitle & " の取得エラー"
+        strXmlFile = System.Windows.Forms.Application.StartupPath & "\INI\H0509YS_売上伝票印刷.xml"
+        strMsgText = "設定ファイル " & strXmlFile & " の取得エラー"
 
         'モジュール(共通)
-        If MyLib.Tool.GetXmlFile(Of XmlData)(strMsgTitle, gudtMyIni, "Shift_JIS") <> 0 Then
+        If MyLib.Tool.GetXmlFile(Of XmlData)(strXmlFile, gudtMyIni, "Shift_JIS") <> 0 Then
             ' End stops the process at once, so FormClosed and its shutdown calls do not run on
             ' this path.
             strMsgText = strMsgText & vbCrLf & "  プログラムの起動を中止します。"
@@ -466,7 +466,7 @@ Partial Public Class H0509YS
         Return rpt
     End Function
     Private Function GetPdfFileName() As String
-        Dim strTitle As String
+        Dim strFileName As String
         Dim intRcd As Integer
 
         gobjCommDB.mstrCSV_Write_Title = lblTitle.Text & "ＰＤＦ書出し"
@@ -479,7 +479,7 @@ Partial Public Class H0509YS
         gobjCommDB.mstrCSV_Write_Filter_Chk = ".PDF"
         gobjCommDB.pfcCSV_Write_Main()
 
-        strTitle = gobjCommDB.mstrCSV_Write_File_Name
+        strFileName = gobjCommDB.mstrCSV_Write_File_Name
         intRcd = gobjCommDB.mintCSV_Write_Status
         ' Status 0 returns the chosen path. Any other status returns "", after showing the message
         ' for code 21 (status 1), 22 (status 2) or 20 (anything else).
@@ -490,7 +490,7 @@ Partial Public Class H0509YS
                 End If
             End With
 
-            Return strTitle
+            Return strFileName
         Else
             If intRcd = 1 Then
                 With gobjCommDB

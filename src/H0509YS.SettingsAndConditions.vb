@@ -61,19 +61,19 @@ Partial Public Class H0509YS
             End If
         End If
         ''日付
-        Dim strHimukeF As String = MyLib.Tool.TrimCLng(txt日付From.Text, "/: ,").ToString
-        Dim strHimukeT As String = MyLib.Tool.TrimCLng(txt日付To.Text, "/: ,").ToString
+        Dim strHizukeF As String = MyLib.Tool.TrimCLng(txt日付From.Text, "/: ,").ToString
+        Dim strHizukeT As String = MyLib.Tool.TrimCLng(txt日付To.Text, "/: ,").ToString
 
         If (txt日付From.Visible = True And txt日付To.Visible = False) _
-        Or (txt日付From.Visible = True And txt日付To.Visible = True And strHimukeF = strHimukeT) Then
-            sb.AppendLine("  and A.S_DATE = " & strHimukeF)
+        Or (txt日付From.Visible = True And txt日付To.Visible = True And strHizukeF = strHizukeT) Then
+            sb.AppendLine("  and A.S_DATE = " & strHizukeF)
         ElseIf txt日付From.Visible = True And txt日付To.Visible = True Then
             ' Date ranges use a fixed eight-digit "99999999" as the open upper end, not the box's
             ' MaxLength. A date range counts as unbounded only when it is exactly 0 to 99999999.
-            If Not strHimukeF = "0" _
-            Or Not strHimukeT = "99999999" Then
+            If Not strHizukeF = "0" _
+            Or Not strHizukeT = "99999999" Then
 
-                sb.AppendLine(" and A.S_DATE BETWEEN " & strHimukeF & " and " & strHimukeT)
+                sb.AppendLine(" and A.S_DATE BETWEEN " & strHizukeF & " and " & strHizukeT)
             End If
         End If
         ''仕入先
