@@ -282,7 +282,6 @@ Partial Public Class H0509YS
         frm.ShowDialog()
         With frm
             If .mblnOutFlag Then
-                Dim i As Integer = intMaster
                 ' Focus moves on only when a code was picked; on cancel it stays on the current
                 ' box.
                 SelectNextControl(ActiveControl, True, True, True, True)
@@ -384,8 +383,8 @@ Partial Public Class H0509YS
         End If
 
         ' The hidden To date is also set to today, so it still holds a valid date.
-        CType(txt日付From, TextBox).Text = Now.ToString("yyyy/MM/dd")
-        CType(txt日付To, TextBox).Text = Now.ToString("yyyy/MM/dd")
+        txt日付From.Text = Now.ToString("yyyy/MM/dd")
+        txt日付To.Text = Now.ToString("yyyy/MM/dd")
     End Sub
 
     ''' <summary>
@@ -426,7 +425,7 @@ Partial Public Class H0509YS
         ' item's flag is 0, so the end date uses the copied month.
         subSYyyyMm_To_SDate()
         If gudt項目Data(C_年月).mintToTxtFlag = 0 Then
-            CType(txt年月To, TextBox).Text = CType(txt年月From, TextBox).Text
+            txt年月To.Text = txt年月From.Text
         End If
         subEYyyyMm_To_EDate()
     End Sub
@@ -472,26 +471,26 @@ Partial Public Class H0509YS
     Public Sub subSYyyyMm_To_SDate()
         ' Removing the slash turns yyyy/MM into a yyyyMM number; an empty or non-numeric month
         ' makes CInt throw.
-        gobj日付管理.mintStart年月度 = CInt(Replace(CType(txt年月From, TextBox).Text, "/", ""))
-        gobj日付管理.mintEnd年月度 = CInt(Replace(CType(txt年月To, TextBox).Text, "/", ""))
+        gobj日付管理.mintStart年月度 = CInt(Replace(txt年月From.Text, "/", ""))
+        gobj日付管理.mintEnd年月度 = CInt(Replace(txt年月To.Text, "/", ""))
         gobj日付管理.Fnc年月範囲取得()
         ' The yyyyMMdd integer is shown as yyyy/MM/dd by the 0000/00/00 format.
-        CType(txt日付From, TextBox).Text = Format(gobj日付管理.mintStart月日付, "0000/00/00")
+        txt日付From.Text = Format(gobj日付管理.mintStart月日付, "0000/00/00")
         txt日付From.Refresh()
     End Sub
 
     Public Sub subEYyyyMm_To_EDate()
-        gobj日付管理.mintStart年月度 = CInt(Replace(CType(txt年月From, TextBox).Text, "/", ""))
-        gobj日付管理.mintEnd年月度 = CInt(Replace(CType(txt年月To, TextBox).Text, "/", ""))
+        gobj日付管理.mintStart年月度 = CInt(Replace(txt年月From.Text, "/", ""))
+        gobj日付管理.mintEnd年月度 = CInt(Replace(txt年月To.Text, "/", ""))
         gobj日付管理.Fnc年月範囲取得()
-        CType(txt日付To, TextBox).Text = Format(gobj日付管理.mintEnd月日付, "0000/00/00")
+        txt日付To.Text = Format(gobj日付管理.mintEnd月日付, "0000/00/00")
         txt日付To.Refresh()
     End Sub
 
     Private Function GetData(ByRef dtbTax As DataTable) As DataTable
         Dim strErrMsg As String
         Dim strSQL As String
-        Dim lngCt As Integer
+        Dim intCount As Integer
 
         strErrMsg = ""
 
@@ -499,19 +498,19 @@ Partial Public Class H0509YS
         ' the count of 0 shows the no-data message.
         strSQL = MakeTaxSQL()
         GetData = New DataTable
-        lngCt = GetToDataTable(dtbTax, strSQL)
-        If 0 < lngCt Then
+        intCount = GetToDataTable(dtbTax, strSQL)
+        If 0 < intCount Then
             strSQL = MakeSQL()
-            lngCt = GetToDataTable(GetData, strSQL)
+            intCount = GetToDataTable(GetData, strSQL)
             GetData = gdtbPrintToNorretra(GetData)
         End If
 
         ' A negative count is treated as a failed read; on either message the caller gets an empty
         ' table.
-        If lngCt = 0 Then           '該当なし
+        If intCount = 0 Then           '該当なし
             strErrMsg = "該当の売上データはありません。"
             MessageBox.Show(strErrMsg, "確認", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-        ElseIf lngCt < 0 Then       'エラー
+        ElseIf intCount < 0 Then       'エラー
             strErrMsg = "売上データの取得に失敗しました。"
             MessageBox.Show(strErrMsg, "確認", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End If
