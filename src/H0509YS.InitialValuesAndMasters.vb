@@ -131,7 +131,6 @@ Partial Public Class H0509YS
     ''' <summary>グループ内の項目の初期化をおこなう</summary>
     Public Sub sub画面初期化(Optional ByVal blnShown As Boolean = False)
 
-        Dim datNow As Date
         Dim datYearMounth As Date
         Dim intNum As Integer
 
@@ -202,8 +201,7 @@ Partial Public Class H0509YS
             ' today.
             If intNum > 0 And intNum <= 7 Then
                 '月末を指定した場合
-                datNow = Today
-                datYearMounth = datNow.AddMonths((intNum - 1) * -1)
+                datYearMounth = Today.AddMonths((intNum - 1) * -1)
                 txt日付From.Text = (New DateTime(datYearMounth.Year, datYearMounth.Month, 1)).ToString("yyyy/MM/dd")
             Else
                 '本日を売上日付開始とする。
@@ -365,7 +363,6 @@ Partial Public Class H0509YS
 #Region "コンボボックス設定処理（ファンクション・サブルーチン）"
     ''' <summary>コンボボックス設定処理（ファンクション・サブルーチン）</summary>
     Private Sub subCboデータ設定()
-        Dim intMain As Integer
         '------------------------------------------------------------
         '主処理
         '------------------------------------------------------------
@@ -432,9 +429,8 @@ Partial Public Class H0509YS
             Call SetMasterFromSNAME(intMain_Kcl, gdtbKisetu, cbo季節From, cbo季節To)
         End If
         '単位
-        intMain = 18
         ' The unit list is always loaded into gdtbTani, with no combo bound to it.
-        Call SetMasterFromSNAME(intMain, gdtbTani, Nothing, Nothing)
+        Call SetMasterFromSNAME(18, gdtbTani, Nothing, Nothing)
     End Sub
     ''' <summary>SNAMEマスタテーブルからコンボボックスへのデータ設定処理</summary>
     ''' <param name="strTable">[I ]テーブル名称</param>

@@ -431,15 +431,13 @@ Partial Public Class H0509YS
     End Sub
 
     Public Function ShowCalendar(ByVal sender As Object, Optional owner As IWin32Window = Nothing) As Boolean
-        Dim lgPos As Point
         With CType(sender, Control)
             ' A disabled control gets no calendar, and False is returned.
             If .Enabled Then
                 With New FrmMCalendar.mFrmMCalendar
                     .Text = "年月日の選択"
                     ' The calendar opens just below the control.
-                    lgPos = CType(sender, Control).PointToScreen(New Point(0, CType(sender, Control).Height))
-                    .Location = lgPos
+                    .Location = CType(sender, Control).PointToScreen(New Point(0, CType(sender, Control).Height))
                     .Ini週開始曜日 = gintIni週開始曜日
 
                     ' The calendar starts on the date already in the box, or on today when the
